@@ -1,0 +1,56 @@
+Partial Class frmMainContacts
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents rbFilterGeneral As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbDefaultSort As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbCopyContact As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbPasteContact As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbGroupPhones As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbContactsPhones As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbRptPhonebyCompany As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRptPhonebyContact As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rgGroupAddresses As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents rbRptAddressCompany As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbRptAddressContact As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbGroupAddresses As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbEnvelopeMail As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbEnvelopeRemittance As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rbAddNew As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents rvSaveChanges As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents largeImages As System.Windows.Forms.ImageList
+    Friend WithEvents pageHome As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgRecords As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgLookup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgCurrent As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgFilters As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgDuplicate As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents pageReports As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents rgRptPhoneLists As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgRptAddresses As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents rgEnvelopes As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar1 As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents colTitle2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnOpenLink As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LayoutControl2 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents dataSpecial As DevExpress.XtraEditors.DataNavigator
+    Friend WithEvents bsSpecial As System.Windows.Forms.BindingSource
+    Friend WithEvents gridSpecial As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView5 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colUniqueID1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colParentUID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colModuleNo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGroupName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTitle1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents dataLinks As DevExpress.XtraEditors.DataNavigator
+    Friend WithEvents MemoEdit1 As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents bsContacts As System.Windows.Forms.BindingSource
+    Friend WithEvents cboRating As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents btnEditLink As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnRemoveGroup As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnAddGroup As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents listGroups As System.Windows.Forms.ListBox
+    Friend WithEvents btnBillState As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtBillCountry As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnOpenAttachment As DevExpress.XtraEditors.SimpleButton
+End Class
