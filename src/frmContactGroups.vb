@@ -99,20 +99,22 @@ Public Class frmContactGroups
 
 
     '------------------------------------------------------------------------
-    '    delete item from Part_Groups
+    '    delete item from Contact_Groups
     '-----------------------------------------------------------------------
     Private Sub DeleteRecord()
         Dim drv As DataRowView = bsContactGroups.Current
         Dim ItemID As String = drv("GroupID")
-        Dim t As Int16 = drv("ItemType")
+        Dim t As Int16 = drv("Type")
         Dim s As String = "Do you really want to delete the selected item?" & vbCrLf & vbCrLf & ItemID
         Try
             If MessageBox.Show(s, "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
-                ' Removes the row from the bound table only; the database copy stays until Update
-                ' runs from the EndEdit button, hence HasChanges.
+                ' DelItem deletes the database copy; the removed row is then accepted so that a
+                ' later Update from the EndEdit button has no delete of its own to send.
+                Dim row As DataRow = drv.Row
                 bsContactGroups.RemoveCurrent()
 
-                Dim n As Boolean = DelItem(drv("GroupID"))
+                Dim n As Boolean = DelItem(ItemID)
+                If n Then row.AcceptChanges()
                 HasChanges = True
             End If
         Catch ex As Exception
@@ -127,9 +129,9 @@ Public Class frmContactGroups
         Me.Cursor = Cursors.WaitCursor
         Dim strConnect As String = MainConnect()
 
-        Dim strSQLex As String = "SELECT GroupID FROM Part_Groups WHERE GroupID = @ItemID"
+        Dim strSQLex As String = "SELECT GroupID FROM Contact_Groups WHERE GroupID = @ItemID"
         Dim strSQL As String
-        strSQL = "DELETE Part_Groups WHERE GroupID = @ItemID_del"
+        strSQL = "DELETE Contact_Groups WHERE GroupID = @ItemID_del"
 
         Dim daPartGroups As SqlClient.SqlDataAdapter = New SqlClient.SqlDataAdapter(strSQLex, strConnect)
         daPartGroups.SelectCommand.Parameters.AddWithValue("@ItemID", ItemID)
@@ -139,8 +141,8 @@ Public Class frmContactGroups
         cnPartGroups.Open()
         Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand(strSQL, cnPartGroups)
         cmd.Parameters.AddWithValue("ItemID_del", ItemID)
-        ' Needs at least one linked Part_Groups row; with none, Rows(0) throws before the delete
-        ' runs and the error reaches DeleteRecord's handler.
+        ' Needs the group's Contact_Groups row; with none, Rows(0) throws before the delete runs
+        ' and the error reaches DeleteRecord's handler.
         Dim dr As DataRow = dtPartGroups.Rows(0)
         Try
             cmd.ExecuteNonQuery()

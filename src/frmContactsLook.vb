@@ -116,6 +116,11 @@ Public Class frmContactsLook
     End Sub
     Private Sub btnAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAccept.Click
         If ckViewPartGroups.Checked Then
+            ' A contact picked in the tree is made the grid's current row too, since the callers
+            ' read bsContacts.Current. Group nodes carry no contact and leave it as it is.
+            If TreeList1.FocusedNode IsNot Nothing AndAlso TreeList1.FocusedNode.Tag IsNot Nothing Then
+                bsContacts.Position = bsContacts.Find("ContactID", New Guid(TreeList1.FocusedNode.Tag.ToString))
+            End If
             Dim drv As DataRowView
             drv = bsContacts.Current
             ' The caller reads the chosen contact from Tag, ContactCompany and ContactRef after an

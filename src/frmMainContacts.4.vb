@@ -1,7 +1,6 @@
 Partial Public Class frmMainContacts
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-    Private Property bsAssets As Object
 
     Private Sub RefreshData()
         'refill the data

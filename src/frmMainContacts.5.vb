@@ -253,10 +253,10 @@ Partial Public Class frmMainContacts
         End If
     End Sub
 
-    Private Sub rbAddNew_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbAddNew.ItemClick
+    Private Sub rbAddNew_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbAddNew.ItemClick, rbDBAddNew.ItemClick
         dataActions("AddNew")
     End Sub
-    Private Sub rvSaveChanges_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rvSaveChanges.ItemClick
+    Private Sub rvSaveChanges_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rvSaveChanges.ItemClick, rbDBPostChanges.ItemClick
         If Rt_Edit = False Then
             NotAllowed()
             Exit Sub

@@ -150,6 +150,10 @@ Public Class frmPrintEnvelope
         PrintEnvelope(True, False)
     End Sub
 
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
+        PrintEnvelope(False, True)
+    End Sub
+
     Private Sub frmPrintEnvelope_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'get company address and fill in return address
         Dim strComp As String = CompanyInformation(False, False, True)

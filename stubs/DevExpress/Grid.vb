@@ -1,0 +1,576 @@
+' Stand-in for DevExpress.XtraGrid (DevExpress WinForms), written from this program's calls.
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.Linq
+Imports System.Windows.Forms
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Views.Grid
+
+Namespace DevExpress.XtraGrid.Columns
+
+    Public Class OptionsColumn
+        Public Property AllowEdit As Boolean = True
+        Public Property ShowInCustomizationForm As Boolean = True
+    End Class
+
+    ''' <summary>A grid column over the field FieldName; hidden until Visible or a VisibleIndex is set.</summary>
+    Public Class GridColumn
+        Inherits Component
+        Friend View As GridView
+        Friend Index As Integer = -1
+        Friend WidthValue As Integer = 75
+
+        Public Property Name As String = ""
+        Public Property FieldName As String = ""
+        Public ReadOnly Property OptionsColumn As New OptionsColumn
+
+        Public Property Width As Integer
+            Get
+                Return WidthValue
+            End Get
+            Set(value As Integer)
+                WidthValue = value
+                If View IsNot Nothing Then View.ColumnsChanged()
+            End Set
+        End Property
+
+        Public Property VisibleIndex As Integer
+            Get
+                Return Index
+            End Get
+            Set(value As Integer)
+                Index = value
+                If View IsNot Nothing Then View.ColumnsChanged()
+            End Set
+        End Property
+
+        Public Property Visible As Boolean
+            Get
+                Return Index >= 0
+            End Get
+            Set(value As Boolean)
+                If value = Visible Then Return
+                VisibleIndex = If(value, Integer.MaxValue, -1)
+            End Set
+        End Property
+
+        ''' <summary>The header: the field name split into words ("ContactName" gives "Contact Name").</summary>
+        Friend ReadOnly Property Caption As String
+            Get
+                Dim sb As New System.Text.StringBuilder
+                For i = 0 To FieldName.Length - 1
+                    Dim c = FieldName(i)
+                    If i > 0 AndAlso ((Char.IsUpper(c) AndAlso Not Char.IsUpper(FieldName(i - 1))) OrElse
+                                      (Char.IsDigit(c) AndAlso Not Char.IsDigit(FieldName(i - 1)))) Then sb.Append(" "c)
+                    sb.Append(c)
+                Next
+                Return sb.ToString
+            End Get
+        End Property
+    End Class
+
+    Public Class GridColumnCollection
+        Inherits System.Collections.ObjectModel.Collection(Of GridColumn)
+        Friend View As GridView
+
+        Public Sub AddRange(columns As GridColumn())
+            For Each c In columns
+                Add(c)
+            Next
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As GridColumn)
+            MyBase.InsertItem(index, item)
+            item.View = View
+            View.ColumnsChanged()
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Base
+
+    Public MustInherit Class BaseView
+        Inherits Component
+        Implements ISupportInitialize
+        Protected InitCount As Integer
+        Private _grid As GridControl
+
+        Public Property Name As String = ""
+
+        Public Property GridControl As GridControl
+            Get
+                Return _grid
+            End Get
+            Set(value As GridControl)
+                _grid = value
+                Rebuild()
+            End Set
+        End Property
+
+        ''' <summary>Fills the grid control from this view when it is the grid's main view.</summary>
+        Friend MustOverride Sub Rebuild()
+        Public MustOverride Sub SaveLayoutToRegistry(path As String)
+        Public MustOverride Sub RestoreLayoutFromRegistry(path As String)
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            InitCount += 1
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            InitCount -= 1
+            If InitCount = 0 Then Rebuild()
+        End Sub
+    End Class
+
+    Public Class ViewCollection
+        Inherits System.Collections.ObjectModel.Collection(Of BaseView)
+
+        Public Sub AddRange(views As BaseView())
+            For Each v In views
+                Add(v)
+            Next
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.Grid
+
+    Public Class GridOptionsView
+        Friend Changed As Action
+        Private _filterRow As Boolean
+        Private _groupPanel As Boolean = True
+
+        Public Property ShowAutoFilterRow As Boolean
+            Get
+                Return _filterRow
+            End Get
+            Set(value As Boolean)
+                _filterRow = value
+                If Changed IsNot Nothing Then Changed()
+            End Set
+        End Property
+
+        Public Property ShowGroupPanel As Boolean
+            Get
+                Return _groupPanel
+            End Get
+            Set(value As Boolean)
+                _groupPanel = value
+                If Changed IsNot Nothing Then Changed()
+            End Set
+        End Property
+    End Class
+
+    Public Class GridOptionsCustomization
+        Public Property AllowGroup As Boolean = True
+    End Class
+
+    ''' <summary>
+    ''' The rows of the grid's BindingSource in a DataGridView, one column for each GridColumn with a
+    ''' FieldName. The find panel, the auto filter row and grouping narrow and order the rows through
+    ''' that BindingSource, keeping any Filter the program itself sets.
+    ''' </summary>
+    Public Class GridView
+        Inherits BaseView
+        Private ReadOnly filterBoxes As New Dictionary(Of GridColumn, TextBox)
+        Private ReadOnly groups As New List(Of GridColumn)
+        Private baseFilter As String = ""
+        Private applied As String
+        Private recheck As Boolean
+        Private sortBeforeGroup As String
+
+        Public ReadOnly Property Columns As New GridColumnCollection With {.View = Me}
+        Public ReadOnly Property OptionsView As New GridOptionsView With {.Changed = AddressOf ShowPanels}
+        Public ReadOnly Property OptionsCustomization As New GridOptionsCustomization
+
+        Private ReadOnly Property Active As Boolean
+            Get
+                Return GridControl IsNot Nothing AndAlso GridControl.MainView Is Me AndAlso InitCount = 0 AndAlso GridControl.InitCount = 0
+            End Get
+        End Property
+
+        Private ReadOnly Property Source As BindingSource
+            Get
+                Return If(GridControl Is Nothing, Nothing, TryCast(GridControl.DataSource, BindingSource))
+            End Get
+        End Property
+
+        Friend Sub ColumnsChanged()
+            If Active Then Rebuild()
+        End Sub
+
+        Friend Overrides Sub Rebuild()
+            If Not Active Then Return
+            Dim dgv = GridControl.Grid
+            Dim props = If(TypeOf GridControl.DataSource Is ITypedList, DirectCast(GridControl.DataSource, ITypedList).GetItemProperties(Nothing), Nothing)
+            dgv.Columns.Clear()
+            ' Columns are added in their shown order (grouped ones first, hidden ones last).
+            Dim n = 0
+            For Each col In Columns.Where(Function(x) x.FieldName <> "").OrderBy(Function(x) If(groups.Contains(x), -1, If(x.Visible, x.Index, Integer.MaxValue))).ToList
+                Dim pd = If(props Is Nothing, Nothing, props.Find(col.FieldName, True))
+                Dim type = If(pd Is Nothing, GetType(String), If(Nullable.GetUnderlyingType(pd.PropertyType), pd.PropertyType))
+                Dim c As DataGridViewColumn = If(type Is GetType(Boolean), New DataGridViewCheckBoxColumn, New DataGridViewTextBoxColumn)
+                c.DataPropertyName = col.FieldName
+                c.HeaderText = col.Caption
+                c.Tag = col
+                c.FillWeight = Math.Max(col.Width, 10)
+                c.ReadOnly = Not col.OptionsColumn.AllowEdit
+                c.Visible = col.Visible
+                If type Is GetType(Date) Then c.DefaultCellStyle.Format = "d"
+                dgv.Columns.Add(c)
+                If col.Visible Then col.Index = n : n += 1
+            Next
+            ShowPanels()
+        End Sub
+
+        Private Shared Function GridColumns(dgv As DataGridView) As IEnumerable(Of DataGridViewColumn)
+            Return dgv.Columns.Cast(Of DataGridViewColumn)()
+        End Function
+
+        Private Shared Function ColumnOf(c As DataGridViewColumn) As GridColumn
+            Return DirectCast(c.Tag, GridColumn)
+        End Function
+
+        ''' <summary>Copies the user's column order, widths and visibility from the screen back to the GridColumns.</summary>
+        Private Sub SyncFromGrid()
+            If Not Active Then Return
+            Dim n = 0
+            For Each c In GridColumns(GridControl.Grid).OrderBy(Function(x) x.DisplayIndex).ThenBy(Function(x) x.Index)
+                Dim col = ColumnOf(c)
+                col.Index = If(c.Visible, n, -1)
+                If c.Visible Then n += 1
+                col.WidthValue = c.Width
+            Next
+        End Sub
+
+        Friend Sub SourceChanging()
+            If Active AndAlso GridControl.Grid.Columns.Count > 0 Then SyncFromGrid()
+        End Sub
+
+        Private Sub ShowPanels()
+            If Not Active Then Return
+            GridControl.GroupPanel.Visible = OptionsView.ShowGroupPanel
+            GridControl.FilterRow.Visible = OptionsView.ShowAutoFilterRow
+            If Not OptionsView.ShowAutoFilterRow Then
+                For Each box In filterBoxes.Values
+                    box.Text = ""
+                Next
+            End If
+            LayoutFilterRow()
+            ShowGroups()
+        End Sub
+
+#Region "Find panel and filter row"
+        Public ReadOnly Property IsFindPanelVisible As Boolean
+            Get
+                Return GridControl IsNot Nothing AndAlso GridControl.FindPanel.Visible
+            End Get
+        End Property
+
+        Public Sub ShowFindPanel()
+            GridControl.FindPanel.Visible = True
+            GridControl.FindBox.Focus()
+        End Sub
+
+        Public Sub HideFindPanel()
+            GridControl.FindBox.Text = ""
+            GridControl.FindPanel.Visible = False
+        End Sub
+
+        ''' <summary>Puts one box above each shown column; typing in it keeps the rows whose value starts with the text.</summary>
+        Friend Sub LayoutFilterRow()
+            If Not Active OrElse Not OptionsView.ShowAutoFilterRow Then Return
+            Dim dgv = GridControl.Grid
+            Dim x = If(dgv.RowHeadersVisible, dgv.RowHeadersWidth, 0) - dgv.HorizontalScrollingOffset
+            For Each box In filterBoxes.Values
+                box.Visible = False
+            Next
+            For Each c In GridColumns(dgv).Where(Function(v) v.Visible).OrderBy(Function(v) v.DisplayIndex).ThenBy(Function(v) v.Index)
+                Dim col = ColumnOf(c), box As TextBox = Nothing
+                If Not filterBoxes.TryGetValue(col, box) Then
+                    box = New TextBox With {.BorderStyle = BorderStyle.FixedSingle}
+                    AddHandler box.TextChanged, Sub() ApplyFilter()
+                    filterBoxes(col) = box
+                    GridControl.FilterRow.Controls.Add(box)
+                End If
+                box.Bounds = New Rectangle(x + 1, 1, Math.Max(c.Width - 2, 1), GridControl.FilterRow.Height - 2)
+                box.Visible = True
+                x += c.Width
+            Next
+        End Sub
+
+        Private Shared Function LikeText(text As String) As String
+            Dim sb As New System.Text.StringBuilder
+            For Each ch In text
+                Select Case ch
+                    Case "'"c : sb.Append("''")
+                    Case "["c, "]"c, "*"c, "%"c : sb.Append("["c).Append(ch).Append("]"c)
+                    Case Else : sb.Append(ch)
+                End Select
+            Next
+            Return sb.ToString
+        End Function
+
+        ''' <summary>The grid's own filter: each find word in some shown column, each filter-row text at the start of its column.</summary>
+        Private Function GridFilter() As String
+            Dim props = DirectCast(GridControl.DataSource, ITypedList).GetItemProperties(Nothing)
+            Dim known = Function(c As GridColumn) props.Find(c.FieldName, True) IsNot Nothing
+            Dim cond = Function(c As GridColumn, pattern As String) "CONVERT([" & c.FieldName & "], 'System.String') LIKE '" & pattern & "'"
+            Dim parts As New List(Of String)
+            Dim shown = Columns.Where(Function(c) c.Visible AndAlso known(c)).ToList
+            For Each word In GridControl.FindBox.Text.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                If shown.Count > 0 Then parts.Add("(" & String.Join(" OR ", shown.Select(Function(c) cond(c, "%" & LikeText(word) & "%"))) & ")")
+            Next
+            For Each kv In filterBoxes
+                If kv.Value.Text <> "" AndAlso kv.Key.Visible AndAlso known(kv.Key) Then parts.Add(cond(kv.Key, LikeText(kv.Value.Text) & "%"))
+            Next
+            Return String.Join(" AND ", parts)
+        End Function
+
+        ''' <summary>Sets the BindingSource's Filter to the program's own filter joined with the grid's.</summary>
+        Friend Sub ApplyFilter()
+            Dim bs = Source
+            If bs Is Nothing OrElse Not Active Then Return
+            Dim current = If(bs.Filter, "")
+            If applied Is Nothing OrElse current <> applied Then baseFilter = current
+            Dim mine = GridFilter()
+            Dim composed = If(mine = "", baseFilter, If(baseFilter = "", mine, "(" & baseFilter & ") AND " & mine))
+            applied = composed
+            If current <> composed Then bs.Filter = If(composed = "", Nothing, composed)
+        End Sub
+
+        ''' <summary>When the program replaces the Filter while the grid filters too, the grid's part is joined again.</summary>
+        Friend Sub SourceListChanged(e As ListChangedEventArgs)
+            Console.WriteLine("DBG LC " & e.ListChangedType.ToString & " applied=" & applied & " recheck=" & recheck & " active=" & Active)
+            If e.ListChangedType <> ListChangedType.Reset OrElse applied Is Nothing OrElse recheck OrElse Not Active Then Return
+            ' The BindingSource takes the new Filter only after this event, so it is compared later.
+            recheck = True
+            GridControl.BeginInvoke(New Action(Sub()
+                                                   recheck = False
+                                                   If Source IsNot Nothing AndAlso If(Source.Filter, "") <> applied AndAlso GridFilter() <> "" Then ApplyFilter()
+                                               End Sub))
+        End Sub
+#End Region
+
+#Region "Grouping and column menu"
+        Private Sub ShowGroups()
+            Dim panel = GridControl.GroupPanel
+            panel.Controls.Clear()
+            If groups.Count = 0 Then
+                panel.Controls.Add(New Label With {.AutoSize = True, .ForeColor = SystemColors.GrayText, .Margin = New Padding(6),
+                    .Text = "Right-click a column header to group by that column"})
+            End If
+            For Each col In groups
+                Dim b As New Button With {.Text = col.Caption & "  x", .AutoSize = True, .FlatStyle = FlatStyle.Flat}
+                AddHandler b.Click, Sub() Group(col, False)
+                panel.Controls.Add(b)
+            Next
+        End Sub
+
+        ''' <summary>Grouped columns come first, the rows are sorted by them and a value repeated from the row above is left blank.</summary>
+        Private Sub Group(col As GridColumn, add As Boolean)
+            Dim bs = Source
+            If bs Is Nothing Then Return
+            SyncFromGrid()
+            If groups.Count = 0 AndAlso add Then sortBeforeGroup = bs.Sort
+            If add Then groups.Add(col) Else groups.Remove(col)
+            bs.Sort = If(groups.Count = 0, sortBeforeGroup, String.Join(", ", groups.Select(Function(g) "[" & g.FieldName & "]")))
+            Rebuild()
+        End Sub
+
+        Friend Sub FormatCell(e As DataGridViewCellFormattingEventArgs)
+            If groups.Count = 0 OrElse e.RowIndex < 1 Then Return
+            Dim dgv = GridControl.Grid
+            Dim col = ColumnOf(dgv.Columns(e.ColumnIndex))
+            Dim depth = groups.IndexOf(col)
+            If depth < 0 Then Return
+            For i = 0 To depth
+                Dim ci = GridColumns(dgv).First(Function(c) c.Tag Is groups(i)).Index
+                If Not Object.Equals(dgv.Rows(e.RowIndex).Cells(ci).Value, dgv.Rows(e.RowIndex - 1).Cells(ci).Value) Then Return
+            Next
+            e.Value = ""
+            e.FormattingApplied = True
+        End Sub
+
+        Friend Sub ShowColumnMenu(column As DataGridViewColumn)
+            Dim col = ColumnOf(column)
+            Dim menu As New ContextMenuStrip
+            If OptionsCustomization.AllowGroup Then
+                Dim grouped = groups.Contains(col)
+                menu.Items.Add(If(grouped, "Ungroup", "Group By This Column"), Nothing, Sub() Group(col, Not grouped))
+                menu.Items.Add(New ToolStripSeparator)
+            End If
+            For Each c In Columns.Where(Function(x) x.FieldName <> "" AndAlso x.OptionsColumn.ShowInCustomizationForm)
+                Dim item As New ToolStripMenuItem(c.Caption) With {.Checked = c.Visible}
+                Dim target = c
+                AddHandler item.Click, Sub()
+                                           SyncFromGrid()
+                                           target.Visible = Not target.Visible
+                                       End Sub
+                menu.Items.Add(item)
+            Next
+            AddHandler menu.Closed, Sub() GridControl.BeginInvoke(New Action(AddressOf menu.Dispose))
+            menu.Show(Cursor.Position)
+        End Sub
+#End Region
+
+#Region "Layout in the registry"
+        ''' <summary>Stores each column's place among the shown columns (-1 hidden) and width under HKEY_CURRENT_USER\path.</summary>
+        Public Overrides Sub SaveLayoutToRegistry(path As String)
+            SyncFromGrid()
+            Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(path)
+                For Each col In Columns
+                    key.SetValue(If(col.Name = "", col.FieldName, col.Name), col.Index & "," & col.Width)
+                Next
+            End Using
+        End Sub
+
+        Public Overrides Sub RestoreLayoutFromRegistry(path As String)
+            Using key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(path)
+                If key Is Nothing Then Return
+                For Each col In Columns
+                    Dim parts = Convert.ToString(key.GetValue(If(col.Name = "", col.FieldName, col.Name), "")).Split(","c)
+                    If parts.Length <> 2 Then Continue For
+                    col.Index = CInt(parts(0))
+                    col.WidthValue = CInt(parts(1))
+                Next
+            End Using
+            Rebuild()
+        End Sub
+#End Region
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid
+
+    ''' <summary>Shows its MainView over DataSource, with the find panel, group panel and filter row above the rows.</summary>
+    Public Class GridControl
+        Inherits Control
+        Implements ISupportInitialize
+        Friend InitCount As Integer
+        Friend ReadOnly Grid As New DataGridView With {
+            .Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
+            .AllowUserToOrderColumns = True, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False,
+            .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill, .RowHeadersWidth = 24, .BorderStyle = BorderStyle.None,
+            .BackgroundColor = SystemColors.Window}
+        Friend ReadOnly FindPanel As New Panel With {.Dock = DockStyle.Top, .Height = 30, .Visible = False}
+        Friend ReadOnly FindBox As New TextBox With {.Location = New Point(56, 5), .Width = 240}
+        Friend ReadOnly GroupPanel As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 30, .BackColor = SystemColors.ControlDark}
+        Friend ReadOnly FilterRow As New Panel With {.Dock = DockStyle.Top, .Height = 22, .Visible = False}
+        Private _source As Object
+        Private _view As BaseView
+
+        Public Property MenuManager As Object
+        Public ReadOnly Property ViewCollection As New ViewCollection
+
+        Public Sub New()
+            Dim close As New Button With {.Text = "x", .Location = New Point(4, 4), .Size = New Size(22, 22), .FlatStyle = FlatStyle.Flat}
+            Dim find As New Button With {.Text = "Find", .Location = New Point(302, 4), .Size = New Size(60, 23)}
+            Dim clear As New Button With {.Text = "Clear", .Location = New Point(366, 4), .Size = New Size(60, 23)}
+            AddHandler close.Click, Sub() If TypeOf _view Is GridView Then DirectCast(_view, GridView).HideFindPanel()
+            AddHandler find.Click, Sub() View(Sub(v) v.ApplyFilter())
+            AddHandler clear.Click, Sub() FindBox.Text = ""
+            AddHandler FindBox.TextChanged, Sub() View(Sub(v) v.ApplyFilter())
+            FindPanel.Controls.AddRange({close, New Label With {.Text = "Find:", .Location = New Point(28, 8), .AutoSize = True}, FindBox, find, clear})
+            Controls.AddRange({Grid, FilterRow, GroupPanel, FindPanel})
+            AddHandler Grid.ColumnWidthChanged, Sub() View(Sub(v) v.LayoutFilterRow())
+            AddHandler Grid.ColumnDisplayIndexChanged, Sub() View(Sub(v) v.LayoutFilterRow())
+            AddHandler Grid.Scroll, Sub() View(Sub(v) v.LayoutFilterRow())
+            AddHandler Grid.SizeChanged, Sub() View(Sub(v) v.LayoutFilterRow())
+            AddHandler Grid.CellFormatting, Sub(s, e) View(Sub(v) v.FormatCell(e))
+            AddHandler Grid.ColumnHeaderMouseClick, Sub(s, e) If e.Button = MouseButtons.Right Then View(Sub(v) v.ShowColumnMenu(Grid.Columns(e.ColumnIndex)))
+        End Sub
+
+        Private Sub View(work As Action(Of GridView))
+            Dim v = TryCast(_view, GridView)
+            If v IsNot Nothing Then work(v)
+        End Sub
+
+        Public Property DataSource As Object
+            Get
+                Return _source
+            End Get
+            Set(value As Object)
+                View(Sub(v) v.SourceChanging())
+                If TypeOf _source Is BindingSource Then RemoveHandler DirectCast(_source, BindingSource).ListChanged, AddressOf SourceListChanged
+                _source = value
+                If TypeOf _source Is BindingSource Then AddHandler DirectCast(_source, BindingSource).ListChanged, AddressOf SourceListChanged
+                Grid.DataSource = value
+                If _view IsNot Nothing Then _view.Rebuild()
+            End Set
+        End Property
+
+        Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
+            View(Sub(v) v.SourceListChanged(e))
+        End Sub
+
+        Public Property MainView As BaseView
+            Get
+                Return _view
+            End Get
+            Set(value As BaseView)
+                _view = value
+                If _view IsNot Nothing Then _view.GridControl = Me
+            End Set
+        End Property
+
+        Public ReadOnly Property IsPrintingAvailable As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+        ''' <summary>Previews the shown rows and columns as printed pages, the columns scaled to the page width.</summary>
+        Public Sub ShowPrintPreview()
+            Dim cols = Grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ThenBy(Function(c) c.Index).ToList
+            Dim total = Math.Max(1, cols.Sum(Function(c) c.Width))
+            Dim row = 0
+            Dim doc As New PrintDocument With {.DocumentName = Name}
+            doc.DefaultPageSettings.Landscape = total > 700
+            AddHandler doc.BeginPrint, Sub() row = 0
+            AddHandler doc.PrintPage,
+                Sub(s, e)
+                    Dim area = e.MarginBounds, lineHeight = Font.Height + 6, y = area.Top
+                    Dim scale = area.Width / total
+                    Using bold As New Font(Font, FontStyle.Bold)
+                        Dim line = Sub(header As Boolean)
+                                       Dim x As Single = area.Left
+                                       For Each c In cols
+                                           Dim r As New RectangleF(x, y, c.Width * scale, lineHeight)
+                                           If header Then e.Graphics.FillRectangle(Brushes.Gainsboro, r)
+                                           e.Graphics.DrawRectangle(Pens.Gray, r.X, r.Y, r.Width, r.Height)
+                                           Dim text = If(header, c.HeaderText, Convert.ToString(Grid.Rows(row).Cells(c.Index).FormattedValue))
+                                           e.Graphics.DrawString(text, If(header, bold, Font), Brushes.Black, RectangleF.Inflate(r, -2, -3))
+                                           x += r.Width
+                                       Next
+                                       y += lineHeight
+                                   End Sub
+                        line(True)
+                        While row < Grid.Rows.Count AndAlso y + lineHeight <= area.Bottom
+                            line(False)
+                            row += 1
+                        End While
+                    End Using
+                    e.HasMorePages = row < Grid.Rows.Count
+                End Sub
+            Using dlg As New PrintPreviewDialog With {.Document = doc, .Width = 900, .Height = 700}
+                dlg.ShowDialog(FindForm())
+            End Using
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            InitCount += 1
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            InitCount -= 1
+            If InitCount = 0 AndAlso _view IsNot Nothing Then _view.Rebuild()
+        End Sub
+    End Class
+
+End Namespace

@@ -1,0 +1,31 @@
+Imports System.Diagnostics
+
+Public Class StartupTests
+
+    Private Shared Function Launch(args As String) As String
+        Dim probe = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(StartupTests).Assembly.Location), "StartupProbe.exe")
+        Dim psi As New ProcessStartInfo("mono", """" & probe & """ " & args) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using p = Process.Start(psi)
+            Dim output = p.StandardOutput.ReadToEnd()
+            Assert.True(p.WaitForExit(60000))
+            Return output
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub BlankCommandLineIsRefused()
+        Dim output = Launch("")
+        Assert.Contains("dialog: Bad Startup:", output)
+        Assert.DoesNotContain("rights:", output)
+    End Sub
+
+    <Fact>
+    Public Sub FullRightsGivesEveryRight()
+        Dim output = Launch("05496 FullRights")
+        Assert.DoesNotContain("dialog:", output)
+        Assert.Contains("rights: " & New String("1"c, 20), output)
+        Assert.Contains("flags: " & String.Join(",", Enumerable.Repeat("True", 10)), output)
+    End Sub
+
+End Class
