@@ -11,12 +11,13 @@ dotnet stubs/SqlServer/bin/Debug/net10.0/SqlServer.dll 51434 "$work/test.db" > "
 server=$!
 trap 'kill $server 2>/dev/null; rm -rf "$work"' EXIT
 for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/51434) 2>/dev/null && break; sleep 0.2; done
-export SSTPREVIEW_OUTPUT_DIR="$work/reports"
+export SSTPREVIEW_OUTPUT_DIR="$work/reports" LAUNCH_LOG="$work/launches.log" PATH="$PWD/tests/tools:$PATH"
 mkdir -p "$SSTPREVIEW_OUTPUT_DIR"
 set +e
 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe \
   tests/Contacts.Tests/bin/Debug/net48/Contacts.Tests.dll -parallel none -noshadow | tee "$work/xunit.log"
 set -e
+kill -0 $server 2>/dev/null || { echo "The SQL Server stand-in stopped:"; tail -20 "$work/sqlserver.log"; }
 summary=$(grep -E "Total: [0-9]+" "$work/xunit.log" | tail -1)
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<< "$summary")
 failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<< "$summary")

@@ -195,11 +195,12 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
-                Return Box.Text
+                ' The base constructor asks for the text before the box exists.
+                Return If(Box Is Nothing, "", Box.Text)
             End Get
             Set(value As String)
                 If value Is Nothing Then value = ""
-                If Box.Text = value Then Return
+                If Box Is Nothing OrElse Box.Text = value Then Return
                 Box.Text = value
                 PostValue()
             End Set
@@ -266,24 +267,36 @@ Namespace DevExpress.XtraEditors
         Private Sub RebuildButtons()
             buttonPanel.Controls.Clear()
             For Each eb In Props.Buttons
-                Dim btn As New Button With {.Dock = DockStyle.Right, .Width = 18, .Tag = eb, .TabStop = False,
-                    .FlatStyle = FlatStyle.System}
-                If eb.Kind = ButtonPredefines.Ellipsis Then btn.Text = "..." Else AddHandler btn.Paint, AddressOf PaintArrow
+                Dim btn As New Button With {.Dock = DockStyle.Right, .Width = 18, .Tag = eb, .TabStop = False}
+                AddHandler btn.Paint, AddressOf PaintGlyph
                 AddHandler btn.Click, Sub(s, a) OnButtonClick(DirectCast(DirectCast(s, Button).Tag, EditorButton))
                 buttonPanel.Controls.Add(btn)
             Next
             buttonPanel.Width = 18 * Props.Buttons.Count
         End Sub
 
-        Private Shared Sub PaintArrow(sender As Object, e As PaintEventArgs)
-            Dim r = DirectCast(sender, Control).ClientRectangle
-            Dim cx = r.Width \ 2, cy = r.Height \ 2
-            e.Graphics.FillPolygon(Brushes.Black, {New Point(cx - 4, cy - 2), New Point(cx + 4, cy - 2), New Point(cx, cy + 2)})
+        Private Shared Sub PaintGlyph(sender As Object, e As PaintEventArgs)
+            Dim btn = DirectCast(sender, Button)
+            Dim cx = btn.Width \ 2, cy = btn.Height \ 2
+            If DirectCast(btn.Tag, EditorButton).Kind = ButtonPredefines.Combo Then
+                e.Graphics.FillPolygon(Brushes.Black, {New Point(cx - 4, cy - 2), New Point(cx + 4, cy - 2), New Point(cx, cy + 2)})
+            Else
+                For dx = -4 To 4 Step 4
+                    e.Graphics.FillRectangle(Brushes.Black, cx + dx - 1, cy + 2, 2, 2)
+                Next
+            End If
         End Sub
 
         Protected Overridable Sub OnButtonClick(button As EditorButton)
             RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(button))
         End Sub
+
+        ''' <summary>A drop-down holding the given control, kept for the editor's life (Mono's message loop fails on a disposed one).</summary>
+        Protected Shared Function DropDownOf(content As Control) As ToolStripDropDown
+            Dim drop As New ToolStripDropDown With {.Padding = Padding.Empty}
+            drop.Items.Add(New ToolStripControlHost(content) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = content.Size})
+            Return drop
+        End Function
     End Class
 
     ''' <summary>A button edit whose combo button drops down Properties.Items.</summary>
@@ -346,26 +359,28 @@ Namespace DevExpress.XtraEditors
             e.Handled = True
         End Sub
 
+        Private list As ListBox
+        Private ReadOnly drop As New ToolStripDropDown With {.Padding = Padding.Empty}
+
         Private Sub ShowDropDown()
             If Props.Items.Count = 0 Then Return
-            Dim list As New ListBox With {.IntegralHeight = False, .BorderStyle = BorderStyle.None}
+            list = New ListBox With {.IntegralHeight = False, .BorderStyle = BorderStyle.None, .Font = Font}
             For Each item In Props.Items
                 list.Items.Add(item)
             Next
             list.SelectedIndex = SelectedIndex
             list.Size = New Size(Width, Math.Min(list.ItemHeight * Props.Items.Count + 4, 200))
-            Dim host As New ToolStripControlHost(list) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = list.Size}
-            Dim drop As New ToolStripDropDown With {.Padding = Padding.Empty}
-            drop.Items.Add(host)
-            Dim pick = Sub()
-                           If list.SelectedIndex >= 0 Then SelectedIndex = list.SelectedIndex
-                           drop.Close()
-                       End Sub
-            AddHandler list.MouseClick, Sub() pick()
-            AddHandler list.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then pick()
-            AddHandler drop.Closed, Sub() drop.Dispose()
+            AddHandler list.MouseClick, Sub() Pick()
+            AddHandler list.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then Pick()
+            drop.Items.Clear()
+            drop.Items.Add(New ToolStripControlHost(list) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .Size = list.Size})
             drop.Show(Me, New Point(0, Height))
             list.Focus()
+        End Sub
+
+        Private Sub Pick()
+            If list.SelectedIndex >= 0 Then SelectedIndex = list.SelectedIndex
+            drop.Close()
         End Sub
     End Class
 
@@ -373,6 +388,8 @@ Namespace DevExpress.XtraEditors
     Public Class DateEdit
         Inherits ButtonEdit
         Private _value As Object = DBNull.Value
+        Private cal As MonthCalendar
+        Private drop As ToolStripDropDown
 
         Public Sub New()
             AddHandler Box.Validating, AddressOf ParseText
@@ -419,16 +436,15 @@ Namespace DevExpress.XtraEditors
                 MyBase.OnButtonClick(button)
                 Return
             End If
-            Dim cal As New MonthCalendar With {.MaxSelectionCount = 1}
+            If drop Is Nothing Then
+                cal = New MonthCalendar With {.MaxSelectionCount = 1}
+                drop = DropDownOf(cal)
+                AddHandler cal.DateSelected, Sub(s, e)
+                                                 EditValue = e.Start.Date
+                                                 drop.Close()
+                                             End Sub
+            End If
             If Not IsDBNull(_value) Then cal.SetDate(CDate(_value))
-            Dim host As New ToolStripControlHost(cal) With {.Margin = Padding.Empty, .Padding = Padding.Empty}
-            Dim drop As New ToolStripDropDown With {.Padding = Padding.Empty}
-            drop.Items.Add(host)
-            AddHandler cal.DateSelected, Sub(s, e)
-                                             EditValue = e.Start.Date
-                                             drop.Close()
-                                         End Sub
-            AddHandler drop.Closed, Sub() drop.Dispose()
             drop.Show(Me, New Point(0, Height))
         End Sub
     End Class

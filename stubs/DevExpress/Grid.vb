@@ -181,7 +181,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private baseFilter As String = ""
         Private applied As String
         Private recheck As Boolean
-        Private sortBeforeGroup As String
+        Private baseSort As String
+        Private sorted As Boolean
+        Private sortColumn As GridColumn
+        Private sortDescending As Boolean
 
         Public ReadOnly Property Columns As New GridColumnCollection With {.View = Me}
         Public ReadOnly Property OptionsView As New GridOptionsView With {.Changed = AddressOf ShowPanels}
@@ -219,6 +222,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 c.Tag = col
                 c.FillWeight = Math.Max(col.Width, 10)
                 c.ReadOnly = Not col.OptionsColumn.AllowEdit
+                c.SortMode = DataGridViewColumnSortMode.Programmatic
+                If col Is sortColumn Then c.HeaderCell.SortGlyphDirection = If(sortDescending, SortOrder.Descending, SortOrder.Ascending)
                 c.Visible = col.Visible
                 If type Is GetType(Date) Then c.DefaultCellStyle.Format = "d"
                 dgv.Columns.Add(c)
@@ -340,12 +345,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim mine = GridFilter()
             Dim composed = If(mine = "", baseFilter, If(baseFilter = "", mine, "(" & baseFilter & ") AND " & mine))
             applied = composed
-            If current <> composed Then bs.Filter = If(composed = "", Nothing, composed)
+            If current = composed Then Return
+            ' Mono's CurrencyManager drops the list reset when its position lies beyond the
+            ' narrowed list, so the position goes to the first row first and back afterwards.
+            Dim item = bs.Current
+            If bs.Count > 0 Then bs.Position = 0
+            bs.Filter = If(composed = "", Nothing, composed)
+            If item IsNot Nothing AndAlso bs.IndexOf(item) > 0 Then bs.Position = bs.IndexOf(item)
         End Sub
 
         ''' <summary>When the program replaces the Filter while the grid filters too, the grid's part is joined again.</summary>
         Friend Sub SourceListChanged(e As ListChangedEventArgs)
-            Console.WriteLine("DBG LC " & e.ListChangedType.ToString & " applied=" & applied & " recheck=" & recheck & " active=" & Active)
             If e.ListChangedType <> ListChangedType.Reset OrElse applied Is Nothing OrElse recheck OrElse Not Active Then Return
             ' The BindingSource takes the new Filter only after this event, so it is compared later.
             recheck = True
@@ -361,7 +371,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim panel = GridControl.GroupPanel
             panel.Controls.Clear()
             If groups.Count = 0 Then
-                panel.Controls.Add(New Label With {.AutoSize = True, .ForeColor = SystemColors.GrayText, .Margin = New Padding(6),
+                panel.Controls.Add(New Label With {.AutoSize = True, .ForeColor = SystemColors.ControlText, .Margin = New Padding(6),
                     .Text = "Right-click a column header to group by that column"})
             End If
             For Each col In groups
@@ -373,13 +383,33 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>Grouped columns come first, the rows are sorted by them and a value repeated from the row above is left blank.</summary>
         Private Sub Group(col As GridColumn, add As Boolean)
+            If Source Is Nothing Then Return
+            SyncFromGrid()
+            If add Then groups.Add(col) Else groups.Remove(col)
+            ApplySort()
+            Rebuild()
+        End Sub
+
+        ''' <summary>A left click on a header sorts by that column, a second click the other way round.</summary>
+        Friend Sub SortBy(column As DataGridViewColumn)
+            Dim col = ColumnOf(column)
+            sortDescending = sortColumn Is col AndAlso Not sortDescending
+            sortColumn = col
+            ApplySort()
+        End Sub
+
+        ''' <summary>Sorts the BindingSource by the grouped columns, then the clicked one; with neither its own Sort comes back.</summary>
+        Private Sub ApplySort()
             Dim bs = Source
             If bs Is Nothing Then Return
-            SyncFromGrid()
-            If groups.Count = 0 AndAlso add Then sortBeforeGroup = bs.Sort
-            If add Then groups.Add(col) Else groups.Remove(col)
-            bs.Sort = If(groups.Count = 0, sortBeforeGroup, String.Join(", ", groups.Select(Function(g) "[" & g.FieldName & "]")))
-            Rebuild()
+            Dim parts = groups.Select(Function(g) g.FieldName).ToList
+            If sortColumn IsNot Nothing AndAlso Not groups.Contains(sortColumn) Then parts.Add(sortColumn.FieldName & If(sortDescending, " DESC", ""))
+            If parts.Count > 0 AndAlso Not sorted Then baseSort = bs.Sort
+            sorted = parts.Count > 0
+            bs.Sort = If(sorted, String.Join(", ", parts), baseSort)
+            For Each c In GridColumns(GridControl.Grid)
+                c.HeaderCell.SortGlyphDirection = If(c.Tag IsNot sortColumn, SortOrder.None, If(sortDescending, SortOrder.Descending, SortOrder.Ascending))
+            Next
         End Sub
 
         Friend Sub FormatCell(e As DataGridViewCellFormattingEventArgs)
@@ -413,7 +443,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                        End Sub
                 menu.Items.Add(item)
             Next
-            AddHandler menu.Closed, Sub() GridControl.BeginInvoke(New Action(AddressOf menu.Dispose))
             menu.Show(Cursor.Position)
         End Sub
 #End Region
@@ -460,10 +489,11 @@ Namespace DevExpress.XtraGrid
             .BackgroundColor = SystemColors.Window}
         Friend ReadOnly FindPanel As New Panel With {.Dock = DockStyle.Top, .Height = 30, .Visible = False}
         Friend ReadOnly FindBox As New TextBox With {.Location = New Point(56, 5), .Width = 240}
-        Friend ReadOnly GroupPanel As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 30, .BackColor = SystemColors.ControlDark}
+        Friend ReadOnly GroupPanel As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 30, .BackColor = SystemColors.ControlLight}
         Friend ReadOnly FilterRow As New Panel With {.Dock = DockStyle.Top, .Height = 22, .Visible = False}
         Private _source As Object
         Private _view As BaseView
+        Private checkedCount As Integer = -1
 
         Public Property MenuManager As Object
         Public ReadOnly Property ViewCollection As New ViewCollection
@@ -483,7 +513,11 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.Scroll, Sub() View(Sub(v) v.LayoutFilterRow())
             AddHandler Grid.SizeChanged, Sub() View(Sub(v) v.LayoutFilterRow())
             AddHandler Grid.CellFormatting, Sub(s, e) View(Sub(v) v.FormatCell(e))
-            AddHandler Grid.ColumnHeaderMouseClick, Sub(s, e) If e.Button = MouseButtons.Right Then View(Sub(v) v.ShowColumnMenu(Grid.Columns(e.ColumnIndex)))
+            AddHandler Grid.ColumnHeaderMouseClick,
+                Sub(s, e)
+                    If e.Button = MouseButtons.Right Then View(Sub(v) v.ShowColumnMenu(Grid.Columns(e.ColumnIndex)))
+                    If e.Button = MouseButtons.Left Then View(Sub(v) v.SortBy(Grid.Columns(e.ColumnIndex)))
+                End Sub
         End Sub
 
         Private Sub View(work As Action(Of GridView))
@@ -505,6 +539,30 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            AddHandler Application.Idle, AddressOf CheckRows
+        End Sub
+
+        Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
+            RemoveHandler Application.Idle, AddressOf CheckRows
+            MyBase.OnHandleDestroyed(e)
+        End Sub
+
+        ''' <summary>
+        ''' Under Mono the rows shown can miss a change of the list: its DataView reports a committed
+        ''' new row as added twice, and a list reset is lost when the BindingSource's position lies
+        ''' beyond the narrowed list (or a PositionChanged handler fails). The rows are then drawn
+        ''' again from the list, once for each new count.
+        ''' </summary>
+        Private Sub CheckRows(sender As Object, e As EventArgs)
+            Dim bs = TryCast(_source, BindingSource)
+            If bs Is Nothing OrElse Grid.Columns.Count = 0 OrElse Grid.Rows.Count = bs.Count OrElse checkedCount = bs.Count Then Return
+            checkedCount = bs.Count
+            If bs.Count > 0 AndAlso (bs.Position < 0 OrElse bs.Position >= bs.Count) Then bs.Position = 0
+            bs.ResetBindings(False)
+        End Sub
+
         Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
             View(Sub(v) v.SourceListChanged(e))
         End Sub
@@ -525,42 +583,88 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        ''' <summary>Previews the shown rows and columns as printed pages, the columns scaled to the page width.</summary>
+        ''' <summary>
+        ''' Shows the shown rows and columns as pages (letter size at 100 dots an inch, the columns
+        ''' scaled to the page width) in a preview window whose Print button sends them to a printer.
+        ''' </summary>
         Public Sub ShowPrintPreview()
             Dim cols = Grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ThenBy(Function(c) c.Index).ToList
             Dim total = Math.Max(1, cols.Sum(Function(c) c.Width))
+            Dim pageSize = If(total > 700, New Size(1100, 850), New Size(850, 1100))
+            Dim pages As New List(Of Bitmap)
             Dim row = 0
-            Dim doc As New PrintDocument With {.DocumentName = Name}
-            doc.DefaultPageSettings.Landscape = total > 700
-            AddHandler doc.BeginPrint, Sub() row = 0
-            AddHandler doc.PrintPage,
-                Sub(s, e)
-                    Dim area = e.MarginBounds, lineHeight = Font.Height + 6, y = area.Top
-                    Dim scale = area.Width / total
-                    Using bold As New Font(Font, FontStyle.Bold)
-                        Dim line = Sub(header As Boolean)
-                                       Dim x As Single = area.Left
-                                       For Each c In cols
-                                           Dim r As New RectangleF(x, y, c.Width * scale, lineHeight)
-                                           If header Then e.Graphics.FillRectangle(Brushes.Gainsboro, r)
-                                           e.Graphics.DrawRectangle(Pens.Gray, r.X, r.Y, r.Width, r.Height)
-                                           Dim text = If(header, c.HeaderText, Convert.ToString(Grid.Rows(row).Cells(c.Index).FormattedValue))
-                                           e.Graphics.DrawString(text, If(header, bold, Font), Brushes.Black, RectangleF.Inflate(r, -2, -3))
-                                           x += r.Width
-                                       Next
-                                       y += lineHeight
-                                   End Sub
-                        line(True)
-                        While row < Grid.Rows.Count AndAlso y + lineHeight <= area.Bottom
-                            line(False)
-                            row += 1
-                        End While
-                    End Using
-                    e.HasMorePages = row < Grid.Rows.Count
-                End Sub
-            Using dlg As New PrintPreviewDialog With {.Document = doc, .Width = 900, .Height = 700}
-                dlg.ShowDialog(FindForm())
+            Do
+                Dim page As New Bitmap(pageSize.Width, pageSize.Height)
+                Using g = Graphics.FromImage(page), bold As New Font(Font, FontStyle.Bold),
+                      oneLine As New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap}
+                    g.Clear(Color.White)
+                    Dim area As New Rectangle(50, 50, pageSize.Width - 100, pageSize.Height - 100)
+                    Dim lineHeight = Font.Height + 6, y = area.Top, scale = area.Width / total
+                    Dim line = Sub(header As Boolean)
+                                   Dim x As Single = area.Left
+                                   For Each c In cols
+                                       Dim r As New RectangleF(x, y, c.Width * scale, lineHeight)
+                                       If header Then g.FillRectangle(Brushes.Gainsboro, r)
+                                       g.DrawRectangle(Pens.Gray, r.X, r.Y, r.Width, r.Height)
+                                       Dim cell = If(header, Nothing, Grid.Rows(row).Cells(c.Index))
+                                       Dim text = If(header, c.HeaderText, If(TypeOf cell.Value Is Boolean, If(CBool(cell.Value), "Yes", ""), Convert.ToString(cell.FormattedValue)))
+                                       g.DrawString(text, If(header, bold, Font), Brushes.Black, RectangleF.Inflate(r, -2, -3), oneLine)
+                                       x += r.Width
+                                   Next
+                                   y += lineHeight
+                               End Sub
+                    line(True)
+                    While row < Grid.Rows.Count AndAlso y + lineHeight <= area.Bottom
+                        line(False)
+                        row += 1
+                    End While
+                End Using
+                pages.Add(page)
+            Loop While row < Grid.Rows.Count
+
+            Dim index = 0
+            Using frm As New Form With {.Text = "Print Preview", .Size = New Size(900, 700), .StartPosition = FormStartPosition.CenterParent}
+                Dim box As New PictureBox With {.Dock = DockStyle.Fill, .SizeMode = PictureBoxSizeMode.Zoom, .BackColor = Color.Gray}
+                Dim bar As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 32}
+                Dim print As New Button With {.Text = "Print..."}, back As New Button With {.Text = "<"}, forward As New Button With {.Text = ">"}
+                Dim label As New Label With {.AutoSize = True, .Margin = New Padding(8)}
+                Dim show = Sub()
+                               box.Image = pages(index)
+                               label.Text = "Page " & (index + 1) & " of " & pages.Count
+                           End Sub
+                AddHandler back.Click, Sub()
+                                           index = Math.Max(0, index - 1)
+                                           show()
+                                       End Sub
+                AddHandler forward.Click, Sub()
+                                              index = Math.Min(pages.Count - 1, index + 1)
+                                              show()
+                                          End Sub
+                AddHandler print.Click,
+                    Sub()
+                        Dim n = 0
+                        Using doc As New PrintDocument With {.DocumentName = Name}
+                            doc.DefaultPageSettings.Landscape = pageSize.Width > pageSize.Height
+                            AddHandler doc.PrintPage, Sub(s, e)
+                                                          e.Graphics.DrawImage(pages(n), e.PageBounds)
+                                                          n += 1
+                                                          e.HasMorePages = n < pages.Count
+                                                      End Sub
+                            Try
+                                doc.Print()
+                            Catch ex As Exception
+                                MessageBox.Show(ex.Message, "Print", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            End Try
+                        End Using
+                    End Sub
+                bar.Controls.AddRange({print, back, forward, label})
+                frm.Controls.AddRange({box, bar})
+                show()
+                frm.ShowDialog(FindForm())
             End Using
+            For Each page In pages
+                page.Dispose()
+            Next
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -12,7 +12,9 @@ Namespace sstDocs
         Inherits Form
 
         Friend Shared ReadOnly TypeNames() As String = {"RTF Document", "Picture/Image Document", "Attachment/Link Document"}
-        Private lvDocs As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .MultiSelect = False, .HideSelection = False}
+        Private gridDocs As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False, .MultiSelect = False,
+            .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .RowHeadersVisible = False, .AutoGenerateColumns = False}
+        Private dtDocs As New DataTable
         Private ReadOnly docs As sstDocs
         Private ReadOnly sConnect As String
         Private ReadOnly iModule As Integer
@@ -25,8 +27,10 @@ Namespace sstDocs
             ClientSize = New Size(460, 320)
             StartPosition = FormStartPosition.CenterParent
             ShowInTaskbar = False : MinimizeBox = False
-            lvDocs.Columns.Add("Document", 260)
-            lvDocs.Columns.Add("Type", 170)
+            dtDocs.Columns.Add("DocumentID", GetType(Guid)) : dtDocs.Columns.Add("Document") : dtDocs.Columns.Add("DocType", GetType(Integer)) : dtDocs.Columns.Add("Type")
+            gridDocs.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "Document", .HeaderText = "Document", .Width = 260})
+            gridDocs.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "Type", .HeaderText = "Type", .Width = 170})
+            gridDocs.DataSource = dtDocs
             Dim bar As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .Height = 36, .FlowDirection = FlowDirection.RightToLeft, .Padding = New Padding(4)}
             Dim btnClose As New Button With {.Text = "Close", .DialogResult = DialogResult.Cancel}
             bar.Controls.Add(btnClose)
@@ -36,8 +40,8 @@ Namespace sstDocs
             AddHandler btnOpen.Click, AddressOf OpenDoc
             AddHandler btnNew.Click, AddressOf NewDoc
             CancelButton = btnClose
-            AddHandler lvDocs.DoubleClick, AddressOf OpenDoc
-            Controls.Add(lvDocs) : Controls.Add(bar)
+            AddHandler gridDocs.CellDoubleClick, AddressOf OpenDoc
+            Controls.Add(gridDocs) : Controls.Add(bar)
         End Sub
 
         Private Function GroupIDs() As DataTable
@@ -45,14 +49,11 @@ Namespace sstDocs
         End Function
 
         Friend Sub LoadDocuments()
-            lvDocs.Items.Clear()
+            dtDocs.Rows.Clear()
             For Each g As DataRow In GroupIDs().Rows
                 For Each r As DataRow In GetTable(sConnect, "SELECT DocumentID, Description, DocType FROM Documents WHERE GroupID = @GroupID ORDER BY Description", "@GroupID", g("GroupID")).Rows
                     Dim iType As Integer = If(IsDBNull(r("DocType")), 0, CInt(r("DocType")))
-                    Dim item As New ListViewItem(r("Description").ToString) With {.Tag = r("DocumentID")}
-                    item.SubItems.Add(If(iType >= 0 AndAlso iType <= 2, TypeNames(iType), iType.ToString))
-                    item.SubItems(1).Tag = iType
-                    lvDocs.Items.Add(item)
+                    dtDocs.Rows.Add(r("DocumentID"), r("Description").ToString, iType, If(iType >= 0 AndAlso iType <= 2, TypeNames(iType), iType.ToString))
                 Next
             Next
         End Sub
@@ -105,26 +106,35 @@ Namespace sstDocs
             End Try
         End Sub
 
+        Private Function CurrentDoc() As DataRow
+            If gridDocs.CurrentRow Is Nothing Then Return Nothing
+            Return CType(gridDocs.CurrentRow.DataBoundItem, DataRowView).Row
+        End Function
+
         Private Sub OpenDoc(sender As Object, e As EventArgs)
-            If lvDocs.SelectedItems.Count = 0 Then Exit Sub
-            Dim item As ListViewItem = lvDocs.SelectedItems(0)
+            Dim doc As DataRow = CurrentDoc()
+            If doc Is Nothing Then Exit Sub
             Try
-                Dim r As DataRow = GetTable(sConnect, "SELECT DocLink, Picture FROM Documents WHERE DocumentID = @DocumentID", "@DocumentID", item.Tag).Rows(0)
-                Select Case CInt(item.SubItems(1).Tag)
+                Dim r As DataRow = GetTable(sConnect, "SELECT DocLink, Picture FROM Documents WHERE DocumentID = @DocumentID", "@DocumentID", doc("DocumentID")).Rows(0)
+                Select Case CInt(doc("DocType"))
                     Case 0
-                        If docs.ShowRTFEditor(r("DocLink").ToString, True, item.Text, "") = 1 Then
-                            Execute(sConnect, "UPDATE Documents SET DocLink = @DocLink WHERE DocumentID = @DocumentID", "@DocLink", docs.RichText, "@DocumentID", item.Tag)
+                        If docs.ShowRTFEditor(r("DocLink").ToString, True, doc("Document").ToString, "") = 1 Then
+                            Execute(sConnect, "UPDATE Documents SET DocLink = @DocLink WHERE DocumentID = @DocumentID", "@DocLink", docs.RichText, "@DocumentID", doc("DocumentID"))
                         End If
                     Case 1
                         If IsDBNull(r("Picture")) Then Throw New InvalidDataException("The document holds no picture.")
                         Using img As Image = Image.FromStream(New MemoryStream(CType(r("Picture"), Byte()))), frm As New Form
-                            frm.Text = item.Text : frm.ClientSize = New Size(Math.Min(img.Width, 800), Math.Min(img.Height, 600))
+                            frm.Text = doc("Document").ToString : frm.ClientSize = New Size(Math.Max(300, Math.Min(img.Width, 800)), Math.Max(200, Math.Min(img.Height, 600)))
                             frm.StartPosition = FormStartPosition.CenterParent : frm.ShowInTaskbar = False
                             frm.Controls.Add(New PictureBox With {.Dock = DockStyle.Fill, .Image = img, .SizeMode = PictureBoxSizeMode.Zoom})
                             frm.ShowDialog(Me)
                         End Using
                     Case Else
-                        Process.Start(r("DocLink").ToString)
+                        Try
+                            Process.Start(r("DocLink").ToString)
+                        Catch ex As Exception
+                            Throw New InvalidOperationException("The link could not be opened: " & r("DocLink").ToString & vbNewLine & vbNewLine & ex.Message)
+                        End Try
                 End Select
             Catch ex As Exception
                 MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -132,11 +142,11 @@ Namespace sstDocs
         End Sub
 
         Private Sub RemoveDoc(sender As Object, e As EventArgs)
-            If lvDocs.SelectedItems.Count = 0 Then Exit Sub
-            Dim item As ListViewItem = lvDocs.SelectedItems(0)
-            If MessageBox.Show("Do you want to remove the document '" & item.Text & "'?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) <> DialogResult.Yes Then Exit Sub
+            Dim doc As DataRow = CurrentDoc()
+            If doc Is Nothing Then Exit Sub
+            If MessageBox.Show("Do you want to remove the document '" & doc("Document").ToString & "'?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) <> DialogResult.Yes Then Exit Sub
             Try
-                Execute(sConnect, "DELETE FROM Documents WHERE DocumentID = @DocumentID", "@DocumentID", item.Tag)
+                Execute(sConnect, "DELETE FROM Documents WHERE DocumentID = @DocumentID", "@DocumentID", doc("DocumentID"))
                 LoadDocuments()
             Catch ex As Exception
                 MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)

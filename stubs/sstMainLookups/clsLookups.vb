@@ -28,20 +28,19 @@ Namespace sstMainLookups
         ' Lists the QuickAssign items of QuickType; the person may add and remove items (unless
         ' ReadOnlyList) and pick one. Returns 1 with qwkText when one is picked, else 0.
         Public Function ShowQuick(ConnectString As String, QuickType As Quick_Type, Caption As String, SelectMode As Boolean, ReadOnlyList As Boolean) As Integer
-            Dim frm As New frmQuick(ConnectString, CInt(QuickType))
-            frm.Text = If(SelectMode, "Select ", "Manage ") & Caption
-            frm.pnlEdit.Visible = Not ReadOnlyList
-            Try
-                frm.LoadItems()
-            Catch ex As Exception
-                MessageBox.Show(ex.Message, "Quick List", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return 0
-            End Try
-            If frm.ShowDialog() = DialogResult.OK Then
+            Using frm As New frmQuick(ConnectString, CInt(QuickType))
+                frm.Text = If(SelectMode, "Select ", "Manage ") & Caption
+                frm.pnlEdit.Visible = Not ReadOnlyList
+                Try
+                    frm.LoadItems()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Quick List", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return 0
+                End Try
+                If frm.ShowDialog() <> DialogResult.OK Then Return 0
                 qwkText = frm.lstItems.Text
                 Return 1
-            End If
-            Return 0
+            End Using
         End Function
 
     End Class
@@ -73,6 +72,8 @@ Namespace sstMainLookups
             Controls.Add(lstItems) : Controls.Add(pnlEdit) : Controls.Add(pnlButtons)
             AcceptButton = btnSelect : CancelButton = btnCancel
             AddHandler btnAdd.Click, AddressOf AddItem
+            AddHandler txtNew.Enter, Sub() AcceptButton = btnAdd
+            AddHandler txtNew.Leave, Sub() AcceptButton = btnSelect
             AddHandler btnRemove.Click, AddressOf RemoveItem
             AddHandler btnSelect.Click, AddressOf PickItem
             AddHandler lstItems.DoubleClick, AddressOf PickItem

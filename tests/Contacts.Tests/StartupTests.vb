@@ -25,7 +25,7 @@ Public Class StartupTests
         Dim output = Launch("05496 FullRights")
         Assert.DoesNotContain("dialog:", output)
         Assert.Contains("rights: " & New String("1"c, 20), output)
-        Assert.Contains("flags: " & String.Join(",", Enumerable.Repeat("True", 10)), output)
+        Assert.Contains("flags: " & String.Join(",", Enumerable.Repeat("True", 10).ToArray()), output)
     End Sub
 
 End Class

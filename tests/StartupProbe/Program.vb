@@ -6,7 +6,7 @@ Module Program
         AddHandler watcher.DialogShown, Sub(caption, text) Console.WriteLine("dialog: " & caption & ": " & text)
         Contacts.modContacts.MainStartup()
         Console.WriteLine("rights: " & Contacts.modContacts.UserModRights)
-        Console.WriteLine("flags: " & String.Join(",", {Contacts.modContacts.Rt_Admin, Contacts.modContacts.Rt_Edit, Contacts.modContacts.Rt_New,
+        Console.WriteLine("flags: " & String.Join(",", New Boolean() {Contacts.modContacts.Rt_Admin, Contacts.modContacts.Rt_Edit, Contacts.modContacts.Rt_New,
             Contacts.modContacts.Rt_Delete, Contacts.modContacts.Rt_Print, Contacts.modContacts.Rt_Reports, Contacts.modContacts.Rt_Grid,
             Contacts.modContacts.Rt_Setup, Contacts.modContacts.Rt_DB, Contacts.modContacts.Rt_Docs}))
     End Sub

@@ -1,0 +1,165 @@
+Imports Contacts
+
+' J3 to J9 and J12: browsing, adding, saving, cancelling, deleting, filtering, copying and exit.
+Public Class RecordTests
+
+    <Fact>
+    Public Sub BrowseMovesTheCurrentContactAndItsLists()
+        Dim first = NewContact(Unique("Aardvark Supply"))
+        Dim second = NewContact(Unique("Beacon Tools"))
+        Sql("INSERT INTO AltContacts (UniqueID, ContactID, AltName) VALUES (@p0, @p1, @p2)", Guid.NewGuid, second, "Alt Person")
+        Ui.Run(Sub()
+                   Using w As New DialogWatcher
+                       Dim f = OpenMain()
+                       ShowContact(f, first)
+                       Dim pos = f.bsContacts.Position
+                       Click(f.rbDBMoveNext)
+                       Assert.Equal(pos + 1, f.bsContacts.Position)
+                       Click(f.rbDBMovePrevious)
+                       Assert.Equal(first, Current(f.bsContacts)("ContactID"))
+                       Assert.Equal(Current(f.bsContacts)("Company"), f.lblCurrentRecord.Caption)
+                       Assert.Equal("Record " & (pos + 1) & " of " & f.bsContacts.Count, f.lblRecOFRec.Caption)
+                       ShowContact(f, second)
+                       Assert.Equal(1, f.bsAltContacts.Count)
+                       Click(f.rbDBMoveLast)
+                       Assert.Equal(f.bsContacts.Count - 1, f.bsContacts.Position)
+                       Assert.False(f.rbDBMoveNext.Enabled)
+                       Click(f.rbDBMoveFirst)
+                       Assert.Equal(0, f.bsContacts.Position)
+                       Assert.False(f.rbDBMovePrevious.Enabled)
+                       f.Close()
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddedContactIsSavedAndComesBackAtTheNextStart()
+        Dim company = Unique("Newly Added")
+        Ui.Run(Sub()
+                   Using w As New DialogWatcher
+                       Dim f = OpenMain()
+                       Click(f.rbDBAddNew)
+                       Dim id As Guid = Current(f.bsContacts)("ContactID")
+                       Assert.NotEqual(Guid.Empty, id)
+                       Assert.Same(f.tabDetails, f.TabControl1.SelectedTabPage)
+                       f.txtCompany.Text = company
+                       f.txtCity.Text = "Dayton"
+                       Click(f.rbDBPostChanges)
+                       f.Close()
+                       Dim again = OpenMain()
+                       ShowContact(again, id)
+                       Assert.Equal(company, Current(again.bsContacts)("Company"))
+                       Assert.Equal("Dayton", again.txtCity.Text)
+                       again.Close()
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CancelDropsTheUnsavedEdit()
+        Dim id = NewContact(Unique("Steady Co"))
+        Ui.Run(Sub()
+                   Using w As New DialogWatcher
+                       Dim f = OpenMain()
+                       ShowContact(f, id)
+                       f.txtCity.Text = "Changed City"
+                       Click(f.rbDBCancelChanges)
+                       Assert.Equal("Springfield", Current(f.bsContacts)("City"))
+                       Click(f.rvSaveChanges)
+                       f.Close()
+                   End Using
+               End Sub)
+        Assert.Equal("Springfield", Sql("SELECT City FROM Contacts WHERE ContactID = @p0", id).Rows(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteAsksThenRemovesTheContactWithItsRows()
+        Dim id = NewContact(Unique("Doomed Ltd"))
+        Dim group = Guid.NewGuid
+        Sql("INSERT INTO Contacts_Assign (AssignID, GroupID, ContactID) VALUES (@p0, @p1, @p2)", Guid.NewGuid, group, id)
+        Sql("INSERT INTO Attachments (AttachID, ParentID, Link) VALUES (@p0, @p1, @p2)", Guid.NewGuid, id, "/tmp/a.txt")
+        Ui.Run(Sub()
+                   Using w As New DialogWatcher
+                       Dim f = OpenMain()
+                       ShowContact(f, id)
+                       w.Answers.Enqueue(DialogResult.No)
+                       Click(f.rbDBDeleteRecord)
+                       Assert.Equal(id, Current(f.bsContacts)("ContactID"))
+                       w.Answers.Enqueue(DialogResult.Yes)
+                       Click(f.rbDBDeleteRecord)
+                       Assert.Equal(-1, f.bsContacts.Find("ContactID", id))
+                       Click(f.rvSaveChanges)
+                       Assert.Equal(2, w.Shown.Count)
+                       f.Close()
+                   End Using
+               End Sub)
+        Assert.Equal(0, Sql("SELECT * FROM Contacts WHERE ContactID = @p0", id).Rows.Count)
+        Assert.Equal(0, Sql("SELECT * FROM Contacts_Assign WHERE ContactID = @p0", id).Rows.Count)
+        Assert.Equal(0, Sql("SELECT * FROM Attachments WHERE ParentID = @p0", id).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FiltersShowOneTypeAndDefaultSortShowsAll()
+        NewContact(Unique("Vendor One"), 0)
+        NewContact(Unique("Contractor One"), 1)
+        Ui.Run(Sub()
+                   Using w As New DialogWatcher
+                       Dim f = OpenMain()
+                       Dim all = f.bsContacts.Count
+                       Click(f.rbFilterContractors)
+                       Assert.True(f.bsContacts.Count > 0 And f.bsContacts.Count < all)
+                       For Each drv As DataRowView In f.bsContacts
+                           Assert.Equal(1S, drv("ContactType"))
+                       Next
+                       Click(f.rbDefaultSort)
+                       Assert.Equal(all, f.bsContacts.Count)
+                       f.Close()
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopyAndPasteCarryTheMajorFieldsOnly()
+        Dim source = NewContact(Unique("Source Inc"), 1)
+        Dim target = NewContact(Unique("Target Inc"), 0, "TGT")
+        Sql("UPDATE Contacts SET Website = NULL, Account = 'ACC-9' WHERE ContactID = @p0", source)
+        Sql("UPDATE Contacts SET Website = 'target.example' WHERE ContactID = @p0", target)
+        Ui.Run(Sub()
+                   Using w As New DialogWatcher
+                       Dim f = OpenMain()
+                       ShowContact(f, source)
+                       Click(f.rbCopyContact)
+                       ShowContact(f, target)
+                       Click(f.rbPasteContact)
+                       Dim drv = Current(f.bsContacts)
+                       Assert.Equal("ACC-9", drv("Account"))
+                       Assert.Equal(1S, drv("ContactType"))
+                       Assert.StartsWith("Source Inc", drv("Company"))
+                       ' A blank source field leaves the target's own value; the reference is not copied.
+                       Assert.Equal("target.example", drv("Website"))
+                       Assert.Equal("TGT", drv("Reference"))
+                       f.Close()
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksToSaveFirst()
+        Dim id = NewContact(Unique("Exit Co"))
+        Ui.Run(Sub()
+                   Using w As New DialogWatcher
+                       Dim f = OpenMain()
+                       ShowContact(f, id)
+                       w.Answers.Enqueue(DialogResult.Cancel)
+                       Click(f.rbExit)
+                       Assert.True(f.Visible)
+                       f.txtCity.Text = "Kept City"
+                       w.Answers.Enqueue(DialogResult.Yes)
+                       Click(f.rbExit)
+                       Assert.True(f.IsDisposed Or Not f.Visible)
+                   End Using
+               End Sub)
+        Assert.Equal("Kept City", Sql("SELECT City FROM Contacts WHERE ContactID = @p0", id).Rows(0)(0))
+    End Sub
+
+End Class
