@@ -35,6 +35,7 @@ Partial Public Class frmMainContacts
                 ' AddingRecord keeps PositionChanged away from the row until its key is set.
                 AddingRecord = True
                 Dim drv As DataRowView = bsContacts.AddNew()
+                bsContacts.Position = bsContacts.IndexOf(drv)
                 drv("ContactID") = Guid.NewGuid
                 drv("Company") = ""
                 AddingRecord = False

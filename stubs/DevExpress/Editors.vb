@@ -143,7 +143,7 @@ Namespace DevExpress.XtraEditors
         Protected Sub PostValue()
             For Each b As Binding In DataBindings
                 Dim bm = b.BindingManagerBase
-                If bm Is Nothing OrElse bm.Count = 0 OrElse bm.Position < 0 Then Continue For
+                If bm Is Nothing OrElse bm.Position < 0 OrElse bm.Position >= bm.Count Then Continue For
                 Dim item = bm.Current
                 Dim pd = bm.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
                 If pd Is Nothing OrElse pd.IsReadOnly Then Continue For

@@ -229,6 +229,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dgv.Columns.Add(c)
                 If col.Visible Then col.Index = n : n += 1
             Next
+            GridControl.ShowRows()
             ShowPanels()
         End Sub
 
@@ -484,7 +485,7 @@ Namespace DevExpress.XtraGrid
         Friend InitCount As Integer
         Friend ReadOnly Grid As New DataGridView With {
             .Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False, .AllowUserToDeleteRows = False,
-            .AllowUserToOrderColumns = True, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False,
+            .AllowUserToOrderColumns = True, .VirtualMode = True, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False,
             .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill, .RowHeadersWidth = 24, .BorderStyle = BorderStyle.None,
             .BackgroundColor = SystemColors.Window}
         Friend ReadOnly FindPanel As New Panel With {.Dock = DockStyle.Top, .Height = 30, .Visible = False}
@@ -493,7 +494,7 @@ Namespace DevExpress.XtraGrid
         Friend ReadOnly FilterRow As New Panel With {.Dock = DockStyle.Top, .Height = 22, .Visible = False}
         Private _source As Object
         Private _view As BaseView
-        Private checkedCount As Integer = -1
+        Private syncing As Boolean
 
         Public Property MenuManager As Object
         Public ReadOnly Property ViewCollection As New ViewCollection
@@ -513,6 +514,9 @@ Namespace DevExpress.XtraGrid
             AddHandler Grid.Scroll, Sub() View(Sub(v) v.LayoutFilterRow())
             AddHandler Grid.SizeChanged, Sub() View(Sub(v) v.LayoutFilterRow())
             AddHandler Grid.CellFormatting, Sub(s, e) View(Sub(v) v.FormatCell(e))
+            AddHandler Grid.CellValueNeeded, AddressOf CellValueNeeded
+            AddHandler Grid.CellValuePushed, AddressOf CellValuePushed
+            AddHandler Grid.CurrentCellChanged, AddressOf CurrentCellChanged
             AddHandler Grid.ColumnHeaderMouseClick,
                 Sub(s, e)
                     If e.Button = MouseButtons.Right Then View(Sub(v) v.ShowColumnMenu(Grid.Columns(e.ColumnIndex)))
@@ -531,13 +535,37 @@ Namespace DevExpress.XtraGrid
             End Get
             Set(value As Object)
                 View(Sub(v) v.SourceChanging())
-                If TypeOf _source Is BindingSource Then RemoveHandler DirectCast(_source, BindingSource).ListChanged, AddressOf SourceListChanged
+                Dim old = TryCast(_source, BindingSource)
+                If old IsNot Nothing Then
+                    RemoveHandler old.ListChanged, AddressOf SourceListChanged
+                    RemoveHandler old.PositionChanged, AddressOf ShowPosition
+                End If
                 _source = value
-                If TypeOf _source Is BindingSource Then AddHandler DirectCast(_source, BindingSource).ListChanged, AddressOf SourceListChanged
-                Grid.DataSource = value
+                Dim bs = TryCast(_source, BindingSource)
+                If bs IsNot Nothing Then
+                    AddHandler bs.ListChanged, AddressOf SourceListChanged
+                    AddHandler bs.PositionChanged, AddressOf ShowPosition
+                End If
                 If _view IsNot Nothing Then _view.Rebuild()
+                ShowRows()
             End Set
         End Property
+
+        ''' <summary>
+        ''' The rows are drawn from the list one item a row (the grid's virtual mode), and the focused
+        ''' row and the list's position follow each other; the grid itself never binds to the list.
+        ''' </summary>
+        Friend Sub ShowRows()
+            Dim bs = TryCast(_source, BindingSource)
+            syncing = True
+            Try
+                Grid.RowCount = If(bs Is Nothing OrElse Grid.Columns.Count = 0, 0, bs.Count)
+                Grid.Invalidate()
+            Finally
+                syncing = False
+            End Try
+            ShowPosition(Nothing, Nothing)
+        End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
@@ -550,21 +578,56 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         ''' <summary>
-        ''' Under Mono the rows shown can miss a change of the list: its DataView reports a committed
-        ''' new row as added twice, and a list reset is lost when the BindingSource's position lies
-        ''' beyond the narrowed list (or a PositionChanged handler fails). The rows are then drawn
-        ''' again from the list, once for each new count.
+        ''' Under Mono a list change can miss the grid: when a PositionChanged handler fails during
+        ''' a refill, the list swallows the error and tells no one else. So when idle, the rows are
+        ''' matched to the list again, and rows with none focused get the first one, as on screen.
         ''' </summary>
         Private Sub CheckRows(sender As Object, e As EventArgs)
             Dim bs = TryCast(_source, BindingSource)
-            If bs Is Nothing OrElse Grid.Columns.Count = 0 OrElse Grid.Rows.Count = bs.Count OrElse checkedCount = bs.Count Then Return
-            checkedCount = bs.Count
-            If bs.Count > 0 AndAlso (bs.Position < 0 OrElse bs.Position >= bs.Count) Then bs.Position = 0
-            bs.ResetBindings(False)
+            If bs Is Nothing OrElse Grid.Columns.Count = 0 Then Return
+            If bs.Count > 0 AndAlso bs.Position < 0 Then bs.Position = 0
+            If Grid.RowCount <> bs.Count Then ShowRows()
+        End Sub
+
+        Private Sub ShowPosition(sender As Object, e As EventArgs)
+            Dim bs = TryCast(_source, BindingSource)
+            Dim col = Grid.Columns.Cast(Of DataGridViewColumn)().FirstOrDefault(Function(c) c.Visible)
+            If bs Is Nothing OrElse col Is Nothing OrElse bs.Position < 0 OrElse bs.Position >= Grid.RowCount Then Return
+            If Grid.CurrentCell IsNot Nothing AndAlso Grid.CurrentCell.RowIndex = bs.Position Then Return
+            syncing = True
+            Try
+                Grid.CurrentCell = Grid(col.Index, bs.Position)
+            Finally
+                syncing = False
+            End Try
+        End Sub
+
+        Private Function Field(column As Integer) As PropertyDescriptor
+            Return DirectCast(_source, BindingSource).GetItemProperties(Nothing).Find(Grid.Columns(column).DataPropertyName, True)
+        End Function
+
+        Private Sub CellValueNeeded(sender As Object, e As DataGridViewCellValueEventArgs)
+            Dim bs = TryCast(_source, BindingSource)
+            If bs Is Nothing OrElse e.RowIndex >= bs.Count OrElse Field(e.ColumnIndex) Is Nothing Then Return
+            Dim value = Field(e.ColumnIndex).GetValue(bs(e.RowIndex))
+            e.Value = If(TypeOf value Is DBNull, Nothing, value)
+        End Sub
+
+        Private Sub CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
+            Dim bs = TryCast(_source, BindingSource)
+            If bs Is Nothing OrElse e.RowIndex >= bs.Count OrElse Field(e.ColumnIndex) Is Nothing Then Return
+            Field(e.ColumnIndex).SetValue(bs(e.RowIndex), If(e.Value, DBNull.Value))
+        End Sub
+
+        Private Sub CurrentCellChanged(sender As Object, e As EventArgs)
+            Dim bs = TryCast(_source, BindingSource)
+            If syncing OrElse bs Is Nothing OrElse Grid.CurrentCell Is Nothing Then Return
+            If bs.Position <> Grid.CurrentCell.RowIndex AndAlso Grid.CurrentCell.RowIndex < bs.Count Then bs.Position = Grid.CurrentCell.RowIndex
         End Sub
 
         Private Sub SourceListChanged(sender As Object, e As ListChangedEventArgs)
             View(Sub(v) v.SourceListChanged(e))
+            ShowRows()
         End Sub
 
         Public Property MainView As BaseView

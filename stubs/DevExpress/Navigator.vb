@@ -202,7 +202,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         ''' <summary>Raises ButtonClick and, unless it is handled, does the button's work on the BindingSource.</summary>
-        Public Sub DoClick(button As NavigatorButton)
+        Private Sub DoClick(button As NavigatorButton)
             Dim e As New NavigatorButtonClickEventArgs(button)
             RaiseEvent ButtonClick(Me, e)
             If e.Handled OrElse _source Is Nothing Then Return

@@ -41,7 +41,7 @@ Public Module App
     End Sub
 
     Public Sub Press(nav As DevExpress.XtraEditors.DataNavigator, button As DevExpress.XtraEditors.NavigatorButton)
-        nav.DoClick(button)
+        GetType(DevExpress.XtraEditors.DataNavigator).GetMethod("DoClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(nav, {button})
         Pump(100)
     End Sub
 

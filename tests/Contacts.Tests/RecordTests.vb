@@ -8,8 +8,7 @@ Public Class RecordTests
         Dim first = NewContact(Unique("Aardvark Supply"))
         Dim second = NewContact(Unique("Beacon Tools"))
         Sql("INSERT INTO AltContacts (UniqueID, ContactID, AltName) VALUES (@p0, @p1, @p2)", Guid.NewGuid, second, "Alt Person")
-        Ui.Run(Sub()
-                   Using w As New DialogWatcher
+        Ui.Run(Sub(w)
                        Dim f = OpenMain()
                        ShowContact(f, first)
                        Dim pos = f.bsContacts.Position
@@ -28,15 +27,13 @@ Public Class RecordTests
                        Assert.Equal(0, f.bsContacts.Position)
                        Assert.False(f.rbDBMovePrevious.Enabled)
                        f.Close()
-                   End Using
                End Sub)
     End Sub
 
     <Fact>
     Public Sub AddedContactIsSavedAndComesBackAtTheNextStart()
         Dim company = Unique("Newly Added")
-        Ui.Run(Sub()
-                   Using w As New DialogWatcher
+        Ui.Run(Sub(w)
                        Dim f = OpenMain()
                        Click(f.rbDBAddNew)
                        Dim id As Guid = Current(f.bsContacts)("ContactID")
@@ -51,15 +48,13 @@ Public Class RecordTests
                        Assert.Equal(company, Current(again.bsContacts)("Company"))
                        Assert.Equal("Dayton", again.txtCity.Text)
                        again.Close()
-                   End Using
                End Sub)
     End Sub
 
     <Fact>
     Public Sub CancelDropsTheUnsavedEdit()
         Dim id = NewContact(Unique("Steady Co"))
-        Ui.Run(Sub()
-                   Using w As New DialogWatcher
+        Ui.Run(Sub(w)
                        Dim f = OpenMain()
                        ShowContact(f, id)
                        f.txtCity.Text = "Changed City"
@@ -67,7 +62,6 @@ Public Class RecordTests
                        Assert.Equal("Springfield", Current(f.bsContacts)("City"))
                        Click(f.rvSaveChanges)
                        f.Close()
-                   End Using
                End Sub)
         Assert.Equal("Springfield", Sql("SELECT City FROM Contacts WHERE ContactID = @p0", id).Rows(0)(0))
     End Sub
@@ -78,8 +72,7 @@ Public Class RecordTests
         Dim group = Guid.NewGuid
         Sql("INSERT INTO Contacts_Assign (AssignID, GroupID, ContactID) VALUES (@p0, @p1, @p2)", Guid.NewGuid, group, id)
         Sql("INSERT INTO Attachments (AttachID, ParentID, Link) VALUES (@p0, @p1, @p2)", Guid.NewGuid, id, "/tmp/a.txt")
-        Ui.Run(Sub()
-                   Using w As New DialogWatcher
+        Ui.Run(Sub(w)
                        Dim f = OpenMain()
                        ShowContact(f, id)
                        w.Answers.Enqueue(DialogResult.No)
@@ -91,7 +84,6 @@ Public Class RecordTests
                        Click(f.rvSaveChanges)
                        Assert.Equal(2, w.Shown.Count)
                        f.Close()
-                   End Using
                End Sub)
         Assert.Equal(0, Sql("SELECT * FROM Contacts WHERE ContactID = @p0", id).Rows.Count)
         Assert.Equal(0, Sql("SELECT * FROM Contacts_Assign WHERE ContactID = @p0", id).Rows.Count)
@@ -102,8 +94,7 @@ Public Class RecordTests
     Public Sub FiltersShowOneTypeAndDefaultSortShowsAll()
         NewContact(Unique("Vendor One"), 0)
         NewContact(Unique("Contractor One"), 1)
-        Ui.Run(Sub()
-                   Using w As New DialogWatcher
+        Ui.Run(Sub(w)
                        Dim f = OpenMain()
                        Dim all = f.bsContacts.Count
                        Click(f.rbFilterContractors)
@@ -114,7 +105,6 @@ Public Class RecordTests
                        Click(f.rbDefaultSort)
                        Assert.Equal(all, f.bsContacts.Count)
                        f.Close()
-                   End Using
                End Sub)
     End Sub
 
@@ -124,8 +114,7 @@ Public Class RecordTests
         Dim target = NewContact(Unique("Target Inc"), 0, "TGT")
         Sql("UPDATE Contacts SET Website = NULL, Account = 'ACC-9' WHERE ContactID = @p0", source)
         Sql("UPDATE Contacts SET Website = 'target.example' WHERE ContactID = @p0", target)
-        Ui.Run(Sub()
-                   Using w As New DialogWatcher
+        Ui.Run(Sub(w)
                        Dim f = OpenMain()
                        ShowContact(f, source)
                        Click(f.rbCopyContact)
@@ -139,15 +128,13 @@ Public Class RecordTests
                        Assert.Equal("target.example", drv("Website"))
                        Assert.Equal("TGT", drv("Reference"))
                        f.Close()
-                   End Using
                End Sub)
     End Sub
 
     <Fact>
     Public Sub ExitAsksToSaveFirst()
         Dim id = NewContact(Unique("Exit Co"))
-        Ui.Run(Sub()
-                   Using w As New DialogWatcher
+        Ui.Run(Sub(w)
                        Dim f = OpenMain()
                        ShowContact(f, id)
                        w.Answers.Enqueue(DialogResult.Cancel)
@@ -157,7 +144,6 @@ Public Class RecordTests
                        w.Answers.Enqueue(DialogResult.Yes)
                        Click(f.rbExit)
                        Assert.True(f.IsDisposed Or Not f.Visible)
-                   End Using
                End Sub)
         Assert.Equal("Kept City", Sql("SELECT City FROM Contacts WHERE ContactID = @p0", id).Rows(0)(0))
     End Sub

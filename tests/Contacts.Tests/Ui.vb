@@ -32,11 +32,21 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
-    ''' <summary>Lets the UI thread handle pending messages (bindings, timers, layout).</summary>
+    ''' <summary>Runs the body on the UI thread with a watcher that answers the program's dialogs.</summary>
+    Public Sub Run(body As Action(Of DialogWatcher))
+        Run(Sub()
+                Using w As New DialogWatcher
+                    body(w)
+                End Using
+            End Sub)
+    End Sub
+
+    ''' <summary>Lets the UI thread handle pending messages and idle work, as its message loop does.</summary>
     Public Sub Pump(Optional ms As Integer = 200)
         Dim until = Date.Now.AddMilliseconds(ms)
         While Date.Now < until
             Application.DoEvents()
+            Application.RaiseIdle(EventArgs.Empty)
             Thread.Sleep(10)
         End While
     End Sub
