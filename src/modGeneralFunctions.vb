@@ -5,7 +5,14 @@ Module modGeneralFunctions
     ''' </summary>
     Public Sub LaunchApp(ByVal sPath As String)
         Try
-            Process.Start(sPath)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                ' Mono opens no document or address itself: the desktop's opener gets it, a local
+                ' path with its folders written the Unix way.
+                If InStr(sPath, ":") = 0 Then sPath = Replace(sPath, "\", "/")
+                Process.Start(New ProcessStartInfo("xdg-open", """" & sPath & """") With {.UseShellExecute = False})
+            Else
+                Process.Start(sPath)
+            End If
         Catch ex As Exception
             MessageBox.Show(ex.Message & vbNewLine & vbNewLine & sPath, "Launch Application", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

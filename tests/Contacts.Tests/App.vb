@@ -29,20 +29,56 @@ Public Module App
         Return f
     End Function
 
-    ''' <summary>Clicks a ribbon button; a disabled one does nothing, as on screen.</summary>
-    Public Sub Click(item As DevExpress.XtraBars.BarItem)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("PerformClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, Nothing)
+    ''' <summary>Calls a method that a control runs when a person uses it, such as PerformClick.</summary>
+    Public Sub Perform(target As Object, method As String, ParamArray args() As Object)
+        Dim t = target.GetType()
+        Dim m As MethodInfo = Nothing
+        While m Is Nothing
+            m = t.GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            t = t.BaseType
+        End While
+        m.Invoke(target, args)
         Pump(100)
     End Sub
 
-    Public Sub Click(button As Button)
-        button.PerformClick()
+    ''' <summary>Clicks a ribbon button; a disabled one does nothing, as on screen.</summary>
+    Public Sub Click(item As DevExpress.XtraBars.BarItem)
+        Perform(item, "PerformClick")
+    End Sub
+
+    ''' <summary>Double-clicks a layout item's caption.</summary>
+    Public Sub DoubleClick(item As DevExpress.XtraLayout.BaseLayoutItem)
+        Perform(item, "RaiseDoubleClick")
+    End Sub
+
+    ''' <summary>Clicks a navigation bar link.</summary>
+    Public Sub Click(item As DevExpress.XtraNavBar.NavBarItem)
+        Fire(item, "LinkClicked", New DevExpress.XtraNavBar.NavBarLinkEventArgs(Nothing))
+    End Sub
+
+    ''' <summary>Clicks the button of a button editor.</summary>
+    Public Sub Click(edit As DevExpress.XtraEditors.ButtonEdit)
+        Fire(edit, "ButtonClick", New DevExpress.XtraEditors.Controls.ButtonPressedEventArgs(edit.Properties.Buttons(0)))
         Pump(100)
+    End Sub
+
+    ''' <summary>The first control of a type (and caption, when given) in a form, searched in depth.</summary>
+    Public Function Find(Of T As Control)(parent As Control, Optional text As String = Nothing) As T
+        For Each c As Control In parent.Controls
+            If TypeOf c Is T AndAlso (text Is Nothing OrElse c.Text.Replace("&", "") = text) Then Return CType(c, T)
+            Dim inner = Find(Of T)(c, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Clicks a button wherever its page of the form is; a disabled one does nothing.</summary>
+    Public Sub Click(button As Button)
+        If button.Enabled Then Perform(button, "OnClick", EventArgs.Empty)
     End Sub
 
     Public Sub Press(nav As DevExpress.XtraEditors.DataNavigator, button As DevExpress.XtraEditors.NavigatorButton)
-        GetType(DevExpress.XtraEditors.DataNavigator).GetMethod("DoClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(nav, {button})
-        Pump(100)
+        Perform(nav, "DoClick", button)
     End Sub
 
     ''' <summary>Makes the contact with this ID the current record.</summary>

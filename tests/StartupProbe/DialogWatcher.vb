@@ -1,6 +1,6 @@
 ' Test helper: answers the modal dialogs that the program opens while a test drives it, the way a
 ' person would: message boxes get the next queued answer (OK when none is queued), and the
-' program's own dialogs go to the handler registered for their form type.
+' program's own dialogs go to the handler registered for their form type or caption.
 Imports System.Reflection
 
 Public Class DialogWatcher
@@ -25,8 +25,9 @@ Public Class DialogWatcher
             Dim text = MessageText(f)
             Shown.Add(f.Text & ": " & text)
             RaiseEvent DialogShown(f.Text, text)
-            If Handlers.ContainsKey(f.GetType().Name) Then
-                Handlers(f.GetType().Name)(f)
+            Dim key = If(Handlers.ContainsKey(f.GetType().Name), f.GetType().Name, f.Text)
+            If Handlers.ContainsKey(key) Then
+                Handlers(key)(f)
             Else
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             End If
