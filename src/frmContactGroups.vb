@@ -103,7 +103,7 @@ Public Class frmContactGroups
     '-----------------------------------------------------------------------
     Private Sub DeleteRecord()
         Dim drv As DataRowView = bsContactGroups.Current
-        Dim ItemID As String = drv("GroupID")
+        Dim ItemID As String = drv("GroupID").ToString
         Dim t As Int16 = drv("Type")
         Dim s As String = "Do you really want to delete the selected item?" & vbCrLf & vbCrLf & ItemID
         Try

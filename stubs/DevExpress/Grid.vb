@@ -557,6 +557,8 @@ Namespace DevExpress.XtraGrid
         ''' </summary>
         Friend Sub ShowRows()
             Dim bs = TryCast(_source, BindingSource)
+            ' Rows with none focused get the first one focused, which moves the list there too.
+            If bs IsNot Nothing AndAlso bs.Count > 0 AndAlso bs.Position < 0 Then bs.Position = 0
             syncing = True
             Try
                 Grid.RowCount = If(bs Is Nothing OrElse Grid.Columns.Count = 0, 0, bs.Count)
@@ -580,13 +582,12 @@ Namespace DevExpress.XtraGrid
         ''' <summary>
         ''' Under Mono a list change can miss the grid: when a PositionChanged handler fails during
         ''' a refill, the list swallows the error and tells no one else. So when idle, the rows are
-        ''' matched to the list again, and rows with none focused get the first one, as on screen.
+        ''' matched to the list again.
         ''' </summary>
         Private Sub CheckRows(sender As Object, e As EventArgs)
             Dim bs = TryCast(_source, BindingSource)
             If bs Is Nothing OrElse Grid.Columns.Count = 0 Then Return
-            If bs.Count > 0 AndAlso bs.Position < 0 Then bs.Position = 0
-            If Grid.RowCount <> bs.Count Then ShowRows()
+            If Grid.RowCount <> bs.Count OrElse (bs.Count > 0 AndAlso bs.Position < 0) Then ShowRows()
         End Sub
 
         Private Sub ShowPosition(sender As Object, e As EventArgs)
