@@ -131,7 +131,12 @@ Namespace sstDocs
                         End Using
                     Case Else
                         Try
-                            Process.Start(r("DocLink").ToString)
+                            ' Mono opens no document or address itself; the desktop's opener does.
+                            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                                Process.Start(New ProcessStartInfo("xdg-open", """" & r("DocLink").ToString & """") With {.UseShellExecute = False})
+                            Else
+                                Process.Start(r("DocLink").ToString)
+                            End If
                         Catch ex As Exception
                             Throw New InvalidOperationException("The link could not be opened: " & r("DocLink").ToString & vbNewLine & vbNewLine & ex.Message)
                         End Try

@@ -27,7 +27,9 @@ Public Class DialogWatcher
             RaiseEvent DialogShown(f.Text, text)
             Dim key = If(Handlers.ContainsKey(f.GetType().Name), f.GetType().Name, f.Text)
             If Handlers.ContainsKey(key) Then
-                Handlers(key)(f)
+                ' Posted, so that the watcher can answer the dialogs the handler itself opens.
+                Dim handler = Handlers(key)
+                f.BeginInvoke(New MethodInvoker(Sub() handler(f)))
             Else
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             End If
