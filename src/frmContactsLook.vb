@@ -126,8 +126,8 @@ Public Class frmContactsLook
             ' The caller reads the chosen contact from Tag, ContactCompany and ContactRef after an
             ' OK result.
             Me.Tag = drv("ContactID")
-            ContactCompany = drv("Company")
-            ContactRef = drv("Reference")
+            ContactCompany = drv("Company").ToString
+            ContactRef = drv("Reference").ToString
         End If
         Me.DialogResult = DialogResult.OK
         Me.Hide()

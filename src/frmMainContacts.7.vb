@@ -102,7 +102,7 @@ Partial Public Class frmMainContacts
         If bsContacts.Count < 1 Then Exit Sub
         Dim drv As DataRowView = bsContacts.Current
         Dim frmDocs As New sstDocs.sstDocs
-        frmDocs.ShowDocuments(MainConnect(), ModuleID, ContactGuid, "Documents for: " & drv("Company").ToString)
+        frmDocs.ShowDocuments(MainConnect(), ModuleID, ContactGuid, drv("Company").ToString)
         frmDocs = Nothing
     End Sub
 #End Region

@@ -29,7 +29,15 @@ Public Class DialogWatcher
             If Handlers.ContainsKey(key) Then
                 ' Posted, so that the watcher can answer the dialogs the handler itself opens.
                 Dim handler = Handlers(key)
-                f.BeginInvoke(New MethodInvoker(Sub() handler(f)))
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        handler(f)
+                                                    Catch ex As Exception
+                                                        ' A failing handler closes its dialog, so the test fails rather than waits.
+                                                        Shown.Add("handler failed: " & ex.ToString())
+                                                        f.DialogResult = DialogResult.Cancel
+                                                    End Try
+                                                End Sub))
             Else
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             End If
