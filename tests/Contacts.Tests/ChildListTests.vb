@@ -37,12 +37,14 @@ Public Class ChildListTests
     Public Sub AttachmentNeedsPathAndDescriptionOpensAndIsRemoved()
         Dim id = NewContact(Unique("Attached"))
         Ui.Run(Sub(w)
+                   TakeLaunches()
                    Dim f = OpenMain()
                    ShowContact(f, id)
                    w.Handlers("frmAttachments") = Sub(d)
                                                       Dim a = CType(d, frmAttachments)
                                                       Click(a.btnAccept)
                                                       a.txtAttachPath.Text = "/tmp/spec sheet.pdf"
+                                                      Click(a.btnTest)
                                                       Click(a.btnAccept)
                                                       a.txtAttachDescription.Text = "Spec sheet"
                                                       Click(a.btnAccept)
@@ -55,9 +57,8 @@ Public Class ChildListTests
                    Assert.Equal("/tmp/spec sheet.pdf", rows.Rows(0)("Link"))
                    Assert.Equal(6000S, rows.Rows(0)("Module"))
 
-                   TakeLaunches()
                    Click(f.btnOpenAttachment)
-                   Assert.Equal({"/tmp/spec sheet.pdf"}, TakeLaunches())
+                   Assert.Equal({"/tmp/spec sheet.pdf", "/tmp/spec sheet.pdf"}, TakeLaunches())
 
                    w.Answers.Enqueue(DialogResult.Yes)
                    Press(f.dataAttachments, f.dataAttachments.Buttons.Remove)

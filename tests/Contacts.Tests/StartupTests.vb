@@ -28,4 +28,14 @@ Public Class StartupTests
         Assert.Contains("flags: " & String.Join(",", Enumerable.Repeat("True", 10).ToArray()), output)
     End Sub
 
+    <Fact>
+    Public Sub OtherUsersGetTheRightsTheServiceKeepsOrAreTurnedAway()
+        Dim output = Launch("05496 ViewOnly")
+        Assert.Contains("rights: 01101111111111111111", output)
+        Assert.Contains("flags: False,False,False,False,True,True,False,False,False,False", output)
+        output = Launch("05496 Nobody")
+        Assert.Contains("dialog: Module Startup: The module encountered an error and will now close.", output)
+        Assert.DoesNotContain("rights:", output)
+    End Sub
+
 End Class
