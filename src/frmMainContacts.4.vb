@@ -1,7 +1,6 @@
 Partial Public Class frmMainContacts
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 
-
     Private Sub RefreshData()
         'refill the data
         Me.taContacts.Fill(Me.EvvaRixDataSet.Contacts)
