@@ -64,8 +64,8 @@ Partial Public Class frmMainContacts
         Dim drv As DataRowView = bsContacts.Current
         Dim msg As String = "Do you want to delete the current record?" & vbCrLf & vbCrLf & drv("Company").ToString
         If MessageBox.Show(msg, "Delete Record", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.No Then Exit Sub
-        ' A contact that was never saved has nothing in the database to delete.
-        If drv.Row.RowState = DataRowState.Added OrElse DelContact(drv("ContactID")) Then DropCurrent(bsContacts)
+        ' A contact that was never saved, still pending or added, has nothing in the database to delete.
+        If drv.IsNew OrElse drv.Row.RowState = DataRowState.Added OrElse DelContact(drv("ContactID")) Then DropCurrent(bsContacts)
     End Sub
 
     ''' <summary>
@@ -211,7 +211,8 @@ Partial Public Class frmMainContacts
             Exit Sub
         End If
         If bsContacts.Count < 1 Then Exit Sub
-        If frmContactGroups.ShowDialog() = DialogResult.OK Then
+        ' Select closes the dialog with OK even when it hands back no group.
+        If frmContactGroups.ShowDialog() = DialogResult.OK AndAlso frmContactGroups.btnSelect.Tag IsNot Nothing Then
             AssignGroup(ContactGuid, frmContactGroups.btnSelect.Tag)
             ShowAssignedGroups()
         End If
@@ -253,7 +254,7 @@ Partial Public Class frmMainContacts
                 If bsAltContacts.Count < 1 Then Exit Sub
                 If MessageBox.Show("Do you want to remove the selected Alternate Contact?", "Delete Record", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.No Then Exit Sub
                 Dim drv As DataRowView = bsAltContacts.Current
-                If drv.Row.RowState = DataRowState.Added OrElse DelAltContact(drv("UniqueID")) Then DropCurrent(bsAltContacts)
+                If drv.IsNew OrElse drv.Row.RowState = DataRowState.Added OrElse DelAltContact(drv("UniqueID")) Then DropCurrent(bsAltContacts)
 
             Case Is = DevExpress.XtraEditors.NavigatorButtonType.EndEdit
                 Try
@@ -299,7 +300,7 @@ Partial Public Class frmMainContacts
                 If bsAttachments.Count < 1 Then Exit Sub
                 If MessageBox.Show("Do you want to remove the selected attachment?", "Delete Record", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.No Then Exit Sub
                 Dim drv As DataRowView = bsAttachments.Current
-                If drv.Row.RowState = DataRowState.Added OrElse DeleteAttachment(drv("AttachID")) Then DropCurrent(bsAttachments)
+                If drv.IsNew OrElse drv.Row.RowState = DataRowState.Added OrElse DeleteAttachment(drv("AttachID")) Then DropCurrent(bsAttachments)
 
             Case Is = DevExpress.XtraEditors.NavigatorButtonType.EndEdit
                 Try
@@ -342,7 +343,7 @@ Partial Public Class frmMainContacts
         If bsLinks.Count < 1 Then Exit Sub
         If MessageBox.Show("Do you want to remove the selected link?", "Remove Link", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.No Then Exit Sub
         Dim drv As DataRowView = bsLinks.Current
-        If drv.Row.RowState = DataRowState.Added OrElse RemoveLink(drv("LinkID")) Then DropCurrent(bsLinks)
+        If drv.IsNew OrElse drv.Row.RowState = DataRowState.Added OrElse RemoveLink(drv("LinkID")) Then DropCurrent(bsLinks)
     End Sub
 #End Region
 

@@ -117,8 +117,9 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' Base of the editors. Bindings added to an editor read the row as usual, but the editor
-    ''' itself writes its value back (DBNull for an empty value) as soon as the user or the
-    ''' program changes it, so an EndEdit of the BindingSource always sees the edit.
+    ''' itself writes its value back as soon as the user or the program changes it, so an EndEdit
+    ''' of the BindingSource always sees the edit. As with a .NET Binding, an empty text goes into
+    ''' a text field as "" and no value as DBNull; an empty box over a DBNull field leaves it so.
     ''' </summary>
     Public Class BaseEdit
         Inherits Control
@@ -150,7 +151,10 @@ Namespace DevExpress.XtraEditors
                 Dim value = TypeDescriptor.GetProperties(Me)(b.PropertyName).GetValue(Me)
                 If b.PropertyName = "SelectedIndex" AndAlso CInt(value) < 0 Then value = Nothing
                 Dim newValue As Object = DBNull.Value
-                If value Is Nothing OrElse IsDBNull(value) OrElse (TypeOf value Is String AndAlso CStr(value) = "") Then
+                If TypeOf value Is String AndAlso CStr(value) = "" AndAlso pd.PropertyType Is GetType(String) Then
+                    If IsDBNull(pd.GetValue(item)) Then Continue For
+                    newValue = ""
+                ElseIf value Is Nothing OrElse IsDBNull(value) OrElse (TypeOf value Is String AndAlso CStr(value) = "") Then
                     Dim drv = TryCast(item, DataRowView)
                     If drv IsNot Nothing AndAlso Not drv.Row.Table.Columns(pd.Name).AllowDBNull Then
                         If pd.PropertyType IsNot GetType(String) Then Continue For

@@ -495,6 +495,9 @@ Namespace DevExpress.XtraGrid
         Private _source As Object
         Private _view As BaseView
         Private syncing As Boolean
+        Private announcedRow As Object
+        Private announcedPosition As Integer = -1
+        Private table As System.Data.DataTable
 
         Public Property MenuManager As Object
         Public ReadOnly Property ViewCollection As New ViewCollection
@@ -559,6 +562,12 @@ Namespace DevExpress.XtraGrid
             Dim bs = TryCast(_source, BindingSource)
             ' Rows with none focused get the first one focused, which moves the list there too.
             If bs IsNot Nothing AndAlso bs.Count > 0 AndAlso bs.Position < 0 Then bs.Position = 0
+            Dim view = If(bs Is Nothing, Nothing, TryCast(bs.List, System.Data.DataView))
+            If view IsNot Nothing AndAlso view.Table IsNot table Then
+                If table IsNot Nothing Then RemoveHandler table.ColumnChanged, AddressOf FieldWritten
+                table = view.Table
+                AddHandler table.ColumnChanged, AddressOf FieldWritten
+            End If
             syncing = True
             Try
                 Grid.RowCount = If(bs Is Nothing OrElse Grid.Columns.Count = 0, 0, bs.Count)
@@ -582,16 +591,45 @@ Namespace DevExpress.XtraGrid
         ''' <summary>
         ''' Under Mono a list change can miss the grid: when a PositionChanged handler fails during
         ''' a refill, the list swallows the error and tells no one else. So when idle, the rows are
-        ''' matched to the list again.
+        ''' matched to the list again. Mono's CurrencyManager also moves to another item without a
+        ''' PositionChanged when the current item is removed or a new Filter leaves its position past
+        ''' the end; then its Refresh announces the item to the bindings and to the program.
         ''' </summary>
         Private Sub CheckRows(sender As Object, e As EventArgs)
             Dim bs = TryCast(_source, BindingSource)
             If bs Is Nothing OrElse Grid.Columns.Count = 0 Then Return
             If Grid.RowCount <> bs.Count OrElse (bs.Count > 0 AndAlso bs.Position < 0) Then ShowRows()
+            If bs.Position < 0 OrElse bs.Position >= bs.Count Then Return
+            If bs.Position = announcedPosition AndAlso RowOf(bs.Current) Is announcedRow Then Return
+            announcedPosition = bs.Position
+            announcedRow = RowOf(bs.Current)
+            bs.CurrencyManager.Refresh()
+        End Sub
+
+        Private Shared Function RowOf(item As Object) As Object
+            Dim drv = TryCast(item, System.Data.DataRowView)
+            Return If(drv Is Nothing, item, drv.Row)
+        End Function
+
+        ''' <summary>
+        ''' A field that code writes into a new row, or into a row not in an edit, tells Mono's
+        ''' CurrencyManager nothing, so the rows are drawn again and the current row's bindings read it.
+        ''' </summary>
+        Private Sub FieldWritten(sender As Object, e As System.Data.DataColumnChangeEventArgs)
+            Dim bs = TryCast(_source, BindingSource)
+            Grid.Invalidate()
+            If bs Is Nothing OrElse bs.Position < 0 OrElse bs.Position >= bs.Count OrElse RowOf(bs.Current) IsNot e.Row Then Return
+            For Each b As Binding In bs.CurrencyManager.Bindings
+                b.ReadValue()
+            Next
         End Sub
 
         Private Sub ShowPosition(sender As Object, e As EventArgs)
             Dim bs = TryCast(_source, BindingSource)
+            If sender IsNot Nothing AndAlso bs IsNot Nothing AndAlso bs.Position >= 0 AndAlso bs.Position < bs.Count Then
+                announcedPosition = bs.Position
+                announcedRow = RowOf(bs.Current)
+            End If
             Dim col = Grid.Columns.Cast(Of DataGridViewColumn)().FirstOrDefault(Function(c) c.Visible)
             If bs Is Nothing OrElse col Is Nothing OrElse bs.Position < 0 OrElse bs.Position >= Grid.RowCount Then Return
             If Grid.CurrentCell IsNot Nothing AndAlso Grid.CurrentCell.RowIndex = bs.Position Then Return

@@ -9,6 +9,11 @@ Public Class ChildListTests
         Ui.Run(Sub(w)
                    Dim f = OpenMain()
                    ShowContact(f, id)
+                   ' A row added and removed before it is saved leaves nothing behind.
+                   Press(f.dataAltContacts, f.dataAltContacts.Buttons.Append)
+                   w.Answers.Enqueue(DialogResult.Yes)
+                   Press(f.dataAltContacts, f.dataAltContacts.Buttons.Remove)
+                   Assert.Equal(0, f.bsAltContacts.Count)
                    Press(f.dataAltContacts, f.dataAltContacts.Buttons.Append)
                    f.AltName.Text = "Sam Second"
                    Press(f.dataAltContacts, f.dataAltContacts.Buttons.EndEdit)
@@ -27,7 +32,7 @@ Public Class ChildListTests
                    Press(f.dataAltContacts, f.dataAltContacts.Buttons.Remove)
                    Assert.Equal(0, f.bsAltContacts.Count)
                    Click(f.rvSaveChanges)
-                   Assert.Equal(3, w.Shown.Count)
+                   Assert.Equal(4, w.Shown.Count)
                    f.Close()
                End Sub)
         Assert.Equal(0, Sql("SELECT * FROM AltContacts WHERE ContactID = @p0", id).Rows.Count)
@@ -40,6 +45,16 @@ Public Class ChildListTests
                    TakeLaunches()
                    Dim f = OpenMain()
                    ShowContact(f, id)
+                   w.Handlers("frmAttachments") = Sub(d)
+                                                      Dim a = CType(d, frmAttachments)
+                                                      a.txtAttachPath.Text = "/tmp/dropped.pdf"
+                                                      a.txtAttachDescription.Text = "Dropped"
+                                                      Click(a.btnAccept)
+                                                  End Sub
+                   Press(f.dataAttachments, f.dataAttachments.Buttons.Append)
+                   w.Answers.Enqueue(DialogResult.Yes)
+                   Press(f.dataAttachments, f.dataAttachments.Buttons.Remove)
+                   Assert.Equal(0, f.bsAttachments.Count)
                    w.Handlers("frmAttachments") = Sub(d)
                                                       Dim a = CType(d, frmAttachments)
                                                       Click(a.btnAccept)
@@ -71,10 +86,15 @@ Public Class ChildListTests
     <Fact>
     Public Sub LinkPointsAtAPickedContactOpensItAndIsRemoved()
         Dim id = NewContact(Unique("Linker"))
-        Dim target = NewContact(Unique("Linked To"))
+        Dim targetName = Unique("Linked To")
+        Dim target = NewContact(targetName)
         Ui.Run(Sub(w)
                    Dim f = OpenMain()
                    ShowContact(f, id)
+                   Press(f.dataLinks, f.dataLinks.Buttons.Append)
+                   w.Answers.Enqueue(DialogResult.Yes)
+                   Press(f.dataLinks, f.dataLinks.Buttons.Remove)
+                   Assert.Equal(0, f.bsLinks.Count)
                    Press(f.dataLinks, f.dataLinks.Buttons.Append)
                    w.Handlers("frmContactsLook") = Sub(d)
                                                        Dim l = CType(d, frmContactsLook)
@@ -82,7 +102,13 @@ Public Class ChildListTests
                                                        l.bsContacts.Position = l.bsContacts.Find("ContactID", target)
                                                        Click(l.btnAccept)
                                                    End Sub
+                   ' The links grid draws the picked contact at once.
+                   f.TabControl1.SelectedTabPage = f.tabOptions
+                   Pump()
+                   Dim drawn As New List(Of Object)
+                   AddHandler CType(Member(f.gridLinked, "Grid"), DataGridView).CellValueNeeded, Sub(s, e) drawn.Add(e.Value)
                    Click(f.btnEditLink)
+                   Assert.Contains(targetName, drawn)
                    Press(f.dataLinks, f.dataLinks.Buttons.EndEdit)
                    Dim link = Sql("SELECT ChildID, Description FROM Rec_Links WHERE ParentID = @p0", id)
                    Assert.Equal(target, link.Rows(0)("ChildID"))

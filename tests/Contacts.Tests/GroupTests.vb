@@ -23,6 +23,20 @@ Public Class GroupTests
                    Dim f = OpenMain()
                    ShowContact(f, id)
                    Assert.Empty(f.listGroups.Items)
+                   ' Select answered No to the unsaved changes prompt hands back no group.
+                   w.Handlers("New Group") = Sub(d)
+                                                 Find(Of TextBox)(d).Text = Unique("Unsaved")
+                                                 d.DialogResult = DialogResult.OK
+                                             End Sub
+                   w.Handlers("frmContactGroups") = Sub(d)
+                                                        Dim g = CType(d, frmContactGroups)
+                                                        Press(g.dataGroups, g.dataGroups.Buttons.Append)
+                                                        w.Answers.Enqueue(DialogResult.No)
+                                                        Click(g.btnSelect)
+                                                    End Sub
+                   Click(f.btnAddGroup)
+                   Assert.Empty(f.listGroups.Items)
+                   Assert.Equal(0, Sql("SELECT * FROM Contacts_Assign WHERE ContactID = @p0", id).Rows.Count)
                    w.Handlers("frmContactGroups") = Sub(d) SelectGroup(d, group)
                    Click(f.btnAddGroup)
                    Assert.Equal({group}, f.listGroups.Items.Cast(Of Object).Select(Function(o) o.ToString))
@@ -33,7 +47,7 @@ Public Class GroupTests
                    f.listGroups.SelectedIndex = 0
                    Click(f.btnRemoveGroup)
                    Assert.Empty(f.listGroups.Items)
-                   Assert.Equal({"Contact Groups: "}, w.Shown)
+                   Assert.Equal(2, w.Shown.Where(Function(s) s.StartsWith("Contact Groups: ")).Count)
                    f.Close()
                End Sub)
         Assert.Equal(0, Sql("SELECT * FROM Contacts_Assign WHERE ContactID = @p0", id).Rows.Count)

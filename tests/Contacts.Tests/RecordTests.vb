@@ -3,6 +3,15 @@ Imports Contacts
 ' J3 to J9 and J12: browsing, adding, saving, cancelling, deleting, filtering, copying and exit.
 Public Class RecordTests
 
+    ''' <summary>The Details tab, the status bar and the child lists all show the current contact.</summary>
+    Private Shared Sub ShowsCurrent(f As frmMainContacts)
+        Dim drv = Current(f.bsContacts)
+        Assert.Equal(drv("Company").ToString, f.txtCompany.Text)
+        Assert.Equal(drv("Company"), f.lblCurrentRecord.Caption)
+        Assert.Equal("Record " & (f.bsContacts.Position + 1) & " of " & f.bsContacts.Count, f.lblRecOFRec.Caption)
+        Assert.Equal(drv("ContactID"), Member(f, "ContactGuid"))
+    End Sub
+
     <Fact>
     Public Sub BrowseMovesTheCurrentContactAndItsLists()
         Dim first = NewContact(Unique("Aardvark Supply"))
@@ -42,12 +51,25 @@ Public Class RecordTests
                        f.txtCompany.Text = company
                        f.txtCity.Text = "Dayton"
                        Click(f.rbDBPostChanges)
+                       ' A contact left without organization, its typed city emptied again.
+                       Click(f.rbDBAddNew)
+                       Dim blank As Guid = Current(f.bsContacts)("ContactID")
+                       f.txtCompany.Text = "Typed"
+                       f.txtCompany.Text = ""
+                       f.txtCity.Text = "Gone"
+                       f.txtCity.Text = ""
+                       Click(f.rvSaveChanges)
                        f.Close()
                        Dim again = OpenMain()
                        ShowContact(again, id)
                        Assert.Equal(company, Current(again.bsContacts)("Company"))
                        Assert.Equal("Dayton", again.txtCity.Text)
+                       ShowContact(again, blank)
+                       TakeReports()
+                       Click(again.rbPrintPreview)
+                       Assert.Single(TakeReports())
                        again.Close()
+                       Assert.Equal({"", ""}, Sql("SELECT Company, City FROM Contacts WHERE ContactID = @p0", blank).Rows(0).ItemArray)
                End Sub)
     End Sub
 
@@ -60,6 +82,12 @@ Public Class RecordTests
                        f.txtCity.Text = "Changed City"
                        Click(f.rbDBCancelChanges)
                        Assert.Equal("Springfield", Current(f.bsContacts)("City"))
+                       Assert.Equal("Springfield", f.txtCity.Text)
+                       Dim count = f.bsContacts.Count
+                       Click(f.rbDBAddNew)
+                       Click(f.rbDBCancelChanges)
+                       Assert.Equal(count, f.bsContacts.Count)
+                       ShowsCurrent(f)
                        Click(f.rvSaveChanges)
                        f.Close()
                End Sub)
@@ -81,8 +109,16 @@ Public Class RecordTests
                        w.Answers.Enqueue(DialogResult.Yes)
                        Click(f.rbDBDeleteRecord)
                        Assert.Equal(-1, f.bsContacts.Find("ContactID", id))
+                       ShowsCurrent(f)
+                       ' A new contact that was never saved leaves the list alone.
+                       Dim count = f.bsContacts.Count
+                       Click(f.rbDBAddNew)
+                       w.Answers.Enqueue(DialogResult.Yes)
+                       Click(f.rbDBDeleteRecord)
+                       Assert.Equal(count, f.bsContacts.Count)
+                       ShowsCurrent(f)
                        Click(f.rvSaveChanges)
-                       Assert.Equal(2, w.Shown.Count)
+                       Assert.Equal(3, w.Shown.Count)
                        f.Close()
                End Sub)
         Assert.Equal(0, Sql("SELECT * FROM Contacts WHERE ContactID = @p0", id).Rows.Count)
@@ -94,6 +130,8 @@ Public Class RecordTests
     Public Sub FiltersShowOneTypeAndDefaultSortShowsAll()
         NewContact(Unique("Vendor One"), 0)
         NewContact(Unique("Contractor One"), 1)
+        NewContact(Unique("Contractor Two"), 1)
+        NewContact(Unique("General One"), 2)
         Ui.Run(Sub(w)
                        Dim f = OpenMain()
                        Dim all = f.bsContacts.Count
@@ -102,6 +140,12 @@ Public Class RecordTests
                        For Each drv As DataRowView In f.bsContacts
                            Assert.Equal(1S, drv("ContactType"))
                        Next
+                       ShowsCurrent(f)
+                       ' From the last contractor, past the end of the general contacts.
+                       Click(f.rbDBMoveLast)
+                       Click(f.rbFilterGeneral)
+                       Assert.Equal(2S, Current(f.bsContacts)("ContactType"))
+                       ShowsCurrent(f)
                        Click(f.rbDefaultSort)
                        Assert.Equal(all, f.bsContacts.Count)
                        f.Close()
@@ -127,6 +171,12 @@ Public Class RecordTests
                        ' A blank source field leaves the target's own value; the reference is not copied.
                        Assert.Equal("target.example", drv("Website"))
                        Assert.Equal("TGT", drv("Reference"))
+                       Assert.Equal(drv("Company"), f.txtCompany.Text)
+                       Click(f.rbAddNew)
+                       Dim pasted As Guid = Current(f.bsContacts)("ContactID")
+                       Click(f.rbPasteContact)
+                       Click(f.rvSaveChanges)
+                       Assert.StartsWith("Source Inc", Sql("SELECT Company FROM Contacts WHERE ContactID = @p0", pasted).Rows(0)(0))
                        f.Close()
                End Sub)
     End Sub
