@@ -73,7 +73,7 @@ Public Class frmStates
         List1.Items.Add("Yukon                  YT")
         List1.Items.Add("----US Territories----")
         List1.Items.Add("Fed. States Miconesia  FM")
-        List1.Items.Add("Guam                   GA")
+        List1.Items.Add("Guam                   GU")
         List1.Items.Add("Marshall Islands       MH")
         List1.Items.Add("North. Mariana Islands MP")
         List1.Items.Add("Palau                  PW")

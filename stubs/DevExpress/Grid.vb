@@ -449,27 +449,35 @@ Namespace DevExpress.XtraGrid.Views.Grid
 #End Region
 
 #Region "Layout in the registry"
-        ''' <summary>Stores each column's place among the shown columns (-1 hidden) and width under HKEY_CURRENT_USER\path.</summary>
+        ''' <summary>
+        ''' Stores each column's place among the shown columns (-1 hidden), width, place among the grouped
+        ''' columns (-1 none) and sort (empty, or whether descending) under HKEY_CURRENT_USER\path.
+        ''' </summary>
         Public Overrides Sub SaveLayoutToRegistry(path As String)
             SyncFromGrid()
             Using key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(path)
                 For Each col In Columns
-                    key.SetValue(If(col.Name = "", col.FieldName, col.Name), col.Index & "," & col.Width)
+                    key.SetValue(If(col.Name = "", col.FieldName, col.Name), col.Index & "," & col.Width & "," & groups.IndexOf(col) & "," & If(col Is sortColumn, sortDescending.ToString, ""))
                 Next
             End Using
         End Sub
 
         Public Overrides Sub RestoreLayoutFromRegistry(path As String)
+            Dim grouped As New SortedList(Of Integer, GridColumn)
             Using key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(path)
                 If key Is Nothing Then Return
                 For Each col In Columns
                     Dim parts = Convert.ToString(key.GetValue(If(col.Name = "", col.FieldName, col.Name), "")).Split(","c)
-                    If parts.Length <> 2 Then Continue For
+                    If parts.Length <> 4 Then Continue For
                     col.Index = CInt(parts(0))
                     col.WidthValue = CInt(parts(1))
+                    If CInt(parts(2)) >= 0 Then grouped.Add(CInt(parts(2)), col)
+                    If parts(3) <> "" Then sortColumn = col : sortDescending = CBool(parts(3))
                 Next
             End Using
+            groups.AddRange(grouped.Values)
             Rebuild()
+            ApplySort()
         End Sub
 #End Region
     End Class

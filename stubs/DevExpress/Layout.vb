@@ -100,11 +100,27 @@ Namespace DevExpress.XtraLayout
                 value = If(value, "")
                 If value = _text Then Return
                 _text = value
+                PostText()
                 RaiseEvent TextChanged(Me, EventArgs.Empty)
                 Dim lc = Owner
                 If lc IsNot Nothing Then lc.Invalidate()
             End Set
         End Property
+
+        ' Writes the caption into the current item of each binding when it differs from it, as the
+        ' editors write their values, so an EndEdit of the BindingSource saves a renamed caption.
+        Private Sub PostText()
+            If _bindings Is Nothing Then Return
+            For Each b As Binding In _bindings
+                Dim bm = b.BindingManagerBase
+                If bm Is Nothing OrElse bm.Position < 0 OrElse bm.Position >= bm.Count Then Continue For
+                Dim pd = bm.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)
+                If pd Is Nothing OrElse Convert.ToString(pd.GetValue(bm.Current)) = _text Then Continue For
+                Dim editable = TryCast(bm.Current, IEditableObject)
+                If editable IsNot Nothing Then editable.BeginEdit()
+                pd.SetValue(bm.Current, _text)
+            Next
+        End Sub
 
         Public ReadOnly Property DataBindings As ControlBindingsCollection Implements IBindableComponent.DataBindings
             Get

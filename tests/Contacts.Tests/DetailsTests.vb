@@ -41,6 +41,9 @@ Public Class DetailsTests
                    w.Handlers("frmStates") = Sub(d) Pick(d, "Yukon", "Select")
                    Click(f.btnBillState)
                    Assert.Equal("YT", f.txtBillState.Text)
+                   w.Handlers("frmStates") = Sub(d) Pick(d, "Guam", "Select")
+                   Click(f.btnBillState)
+                   Assert.Equal("GU", f.txtBillState.Text)
                    w.Handlers("frmStates") = Sub(d) Pick(d, "----CANADA----", "Select")
                    Click(f.btnSelectState)
                    w.Handlers("frmStates") = Sub(d) Find(Of Button)(d, "Select").PerformClick()
@@ -102,7 +105,12 @@ Public Class DetailsTests
                                               End Sub
                    DoubleClick(f.lblUser1)
                    Assert.Equal("Service Tier For The Long", f.lblUser1.Text)
+                   Click(f.rvSaveChanges)
                    f.Close()
+                   Dim again = OpenMain()
+                   ShowContact(again, id)
+                   Assert.Equal("Service Tier For The Long", again.lblUser1.Text)
+                   again.Close()
                End Sub)
     End Sub
 
