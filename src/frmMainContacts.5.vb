@@ -336,7 +336,7 @@ Partial Public Class frmMainContacts
         End Select
     End Sub
     Private Sub SaveSpecials()
-        If Me.bsSpecial.Count > 0 Then
+        If Me.bsSpecial.Count > 0 OrElse Me.EvvaRixDataSet.Special.GetChanges() IsNot Nothing Then
             Try
                 bsSpecial.EndEdit()
                 ' Update writes every pending change in the Special table, including rows removed
