@@ -161,15 +161,14 @@ Public Class frmPrintEnvelope
 
         'push down
         Dim nLen As Integer = Len(strComp)
-        ' When strComp contains any line break, the first pass drops its last character and
-        ' leaves; otherwise the full text stays.
-        For sp = nLen To 0 Step -1
-            If InStr(strComp, vbCrLf) Then
-                Me.memoReturn.Text = Mid(strComp, 1, nLen - 1)
-                Exit Sub
+        ' Trailing line break characters are dropped; the rest of the text stays.
+        For sp = nLen To 1 Step -1
+            If Mid(strComp, sp, 1) <> vbCr AndAlso Mid(strComp, sp, 1) <> vbLf Then
+                Exit For
             End If
             nLen = nLen - 1
         Next
+        Me.memoReturn.Text = Mid(strComp, 1, nLen)
     End Sub
 
 End Class
