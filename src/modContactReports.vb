@@ -166,8 +166,8 @@ Module modContactReports
         Dim strTitle As String
 
         ' Get the company information
-        strTitle = rdr("Company")
-        ' Company is read without a DBNull check. The title comes out as "Company - Reference",
+        strTitle = rdr("Company").ToString
+        ' A null Company gives an empty string. The title comes out as "Company - Reference",
         ' with the contact name on a second line when present, so the page header can be two lines
         ' high.
         If IsDBNull(rdr("Reference")) = False Then
@@ -186,6 +186,7 @@ Module modContactReports
         ' own query.
         GeneralInfo(_Document, rdr)
         MainContact(_Document, rdr)
+        rdr.Close()
         PrintSpecialFields(_Document, RecGuid.ToString)
 
         'Cleanup and exit
@@ -218,8 +219,8 @@ Module modContactReports
 
         rndrInfoRow(_table, 1, " ", " ")
 
-        ' Company has no DBNull check, unlike the other columns.
-        rndrInfoRow(_table, 2, "Company:", rdr("Company"))
+        ' A null Company prints as an empty value.
+        rndrInfoRow(_table, 2, "Company:", rdr("Company").ToString)
         If IsDBNull(rdr("Reference")) = False Then
             rndrInfoRow(_table, 3, "Reference:", rdr("Reference"))
         Else : rndrInfoRow(_table, 3, "Reference:", " ")
@@ -568,14 +569,14 @@ Module modContactReports
 
         rndrInfoRow(_table, 1, " ", " ")
 
-        InfoRow(_table, 2, rdr("Title1"), rdr, "Field1")
-        InfoRow(_table, 3, rdr("Title2"), rdr, "Field2")
-        InfoRow(_table, 4, rdr("Title3"), rdr, "Field3")
-        InfoRow(_table, 5, rdr("Title4"), rdr, "Field4")
-        InfoRow(_table, 6, rdr("Title5"), rdr, "Field5")
-        InfoRow(_table, 7, rdr("Title6"), rdr, "Field6")
-        InfoRow(_table, 8, rdr("Title7"), rdr, "Field7")
-        InfoRow(_table, 9, rdr("Title8"), rdr, "Field8")
+        InfoRow(_table, 2, rdr("Title1").ToString, rdr, "Field1")
+        InfoRow(_table, 3, rdr("Title2").ToString, rdr, "Field2")
+        InfoRow(_table, 4, rdr("Title3").ToString, rdr, "Field3")
+        InfoRow(_table, 5, rdr("Title4").ToString, rdr, "Field4")
+        InfoRow(_table, 6, rdr("Title5").ToString, rdr, "Field5")
+        InfoRow(_table, 7, rdr("Title6").ToString, rdr, "Field6")
+        InfoRow(_table, 8, rdr("Title7").ToString, rdr, "Field7")
+        InfoRow(_table, 9, rdr("Title8").ToString, rdr, "Field8")
 
         rndrInfoRow(_table, 11, " ", " ")
 
