@@ -29,7 +29,7 @@ Module modContacts
         If Command() <> Nothing Then Param = Trim(Command())
         If Command() = "DevLaunch" Then
         End If
-        If Trim(Param) = "" And Mid(Param, 1, 5) <> "05496" And Param <> "DevLaunch" Then
+        If Trim(Param) = "" Or (Mid(Param, 1, 5) <> "05496" And Param <> "DevLaunch") Then
             Dim msgtext As String
             msgtext = "Illegal execution of application module. Module will now end." & vbNewLine & vbNewLine
             msgtext = msgtext & "Modules can only be launched from within the application itself."
@@ -196,7 +196,7 @@ Module modContacts
         End Try
         Dim SQLcmd As New SqlClient.SqlCommand(sSQL, SQLConnect)
         SQLcmd.Parameters.AddWithValue("@Reference", IDtoCheck)
-        Dim SQLRead As SqlClient.SqlDataReader = SQLcmd.ExecuteReader
+        Dim SQLRead As SqlClient.SqlDataReader = SQLcmd.ExecuteReader(CommandBehavior.CloseConnection)
 
         If SQLRead.HasRows Then
             Try
@@ -211,6 +211,7 @@ Module modContacts
                 If GiveFeedback Then
                     MessageBox.Show(ex.Message, "Check Task ID", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
+                SQLRead.Close()
                 Exit Function
             End Try
         End If
@@ -253,6 +254,8 @@ Module modContacts
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Get Vendor Information Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If SQLRead IsNot Nothing Then SQLRead.Close()
         End Try
         ContactAddress = sAddress
     End Function
