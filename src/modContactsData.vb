@@ -46,12 +46,13 @@ Module modContactsData
         Try
             Dim objCmd As New SqlCommand(strSql, cnRecords)
 
-            objData = objCmd.ExecuteReader()
+            objData = objCmd.ExecuteReader(CommandBehavior.CloseConnection)
             'return the datareader result value
             MainDataReader = objData
         Catch exc As Exception
             ' The SQL is appended so the failing statement can be seen in the message.
             ' MainDataReader stays Nothing.
+            cnRecords.Close()
             MessageBox.Show(exc.Message & vbCrLf & strSql, "Open Data Reader", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -103,9 +104,9 @@ Module modContactsData
         DelALL_Attachments(RecID)
         DelALL_Links(RecID)
 
-        DelContactRecord(RecID)
-        ' True means every step ran without an exception escaping. The helpers' Boolean results
-        ' are not checked, and each helper reports its own errors in a message box.
+        If Not DelContactRecord(RecID) Then Exit Function
+        ' True means every step ran without an exception escaping and the contact row was deleted.
+        ' The child helpers' Boolean results are not checked, and each helper reports its own errors in a message box.
         DelContact = True
 
     End Function
@@ -611,9 +612,9 @@ Module modContactsData
             ' If a row fails, the exception stops Update at that row. Rows already sent stay saved
             ' in the database, and the rest stay pending in ds, so the user can retry.
             da.Update(ds, TableName)
-            ' This accepts pending changes in every table of ds, not only TableName. Any edits to
-            ' other tables that were not posted are lost as changes.
-            ds.AcceptChanges()
+            ' This accepts pending changes only in TableName. Edits to other tables of ds stay
+            ' pending.
+            ds.Tables(TableName).AcceptChanges()
             PostMainChanges = True
             Exit Function
         Catch exc As Exception
