@@ -71,6 +71,7 @@ Public Class frmContactsLook
                 NewChildNode.Tag = reader("ContactGuid").ToString
             Loop
         End If
+        reader.Close()
     End Sub
     Private Sub CreateParentNode(ByVal tl As TreeList, ByVal GroupTitle As String, ByVal ParentID As Guid)
         Dim NewParentNode As TreeListNode = Nothing
