@@ -62,7 +62,7 @@ Partial Public Class frmMainContacts
             drv = bsContacts.Current()
 
             Me.ContactGuid = drv("ContactID")
-            lblCurrentRecord.Caption = drv("Company")
+            lblCurrentRecord.Caption = drv("Company").ToString
             ' Each child list is filtered to the current contact. The key column differs per
             ' table: ParentID, ContactID and ParentUID. The ID is compared as a quoted string.
             bsAttachments.Filter = "ParentID = '" & drv("ContactID").ToString & "'"
