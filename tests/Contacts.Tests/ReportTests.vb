@@ -44,6 +44,29 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ContactWithoutCompanyAndUntitledSpecialFieldsPrints()
+        Dim id = NewContact(Unique("Nameless"))
+        Sql("UPDATE Contacts SET Company = NULL WHERE ContactID = @p0", id)
+        Sql("INSERT INTO Special (UniqueID, ParentUID, ModuleNo, GroupName, Title1, Field1) VALUES (@p0, @p1, 6000, 'Sizes', 'Shirt', 'Large')", Guid.NewGuid, id)
+        Try
+            Ui.Run(Sub(w)
+                       Dim f = OpenMain()
+                       ShowContact(f, id)
+                       Assert.Equal("", f.lblCurrentRecord.Caption)
+                       TakeReports()
+                       Click(f.rbPrintPreview)
+                       f.Close()
+                   End Sub)
+        Finally
+            Sql("DELETE FROM Special WHERE ParentUID = @p0", id)
+            Sql("DELETE FROM Contacts WHERE ContactID = @p0", id)
+        End Try
+        Dim lines = TakeReports().Single().Split({vbLf}, StringSplitOptions.None).Select(Function(l) l.Trim()).ToList()
+        Assert.Contains("Company:", lines)
+        Assert.Contains(lines, Function(l) l.StartsWith("Shirt") And l.EndsWith("Large"))
+    End Sub
+
+    <Fact>
     Public Sub ListWithNoDataShowsNoReport()
         Ui.Run(Sub(w)
                    TakeReports()

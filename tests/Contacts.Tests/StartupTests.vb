@@ -14,8 +14,11 @@ Public Class StartupTests
     End Function
 
     <Fact>
-    Public Sub BlankCommandLineIsRefused()
+    Public Sub BlankOrForeignCommandLineIsRefused()
         Dim output = Launch("")
+        Assert.Contains("dialog: Bad Startup:", output)
+        Assert.DoesNotContain("rights:", output)
+        output = Launch("Nobody")
         Assert.Contains("dialog: Bad Startup:", output)
         Assert.DoesNotContain("rights:", output)
     End Sub
