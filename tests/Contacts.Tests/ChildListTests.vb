@@ -1,6 +1,6 @@
 Imports Contacts
 
-' J20 to J23: alternate contacts, attachments, linked contacts and special fields of a contact.
+' Alternate contacts, attachments, linked contacts and special fields of a contact.
 Public Class ChildListTests
 
     <Fact>

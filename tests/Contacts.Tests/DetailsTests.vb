@@ -1,6 +1,6 @@
 Imports Contacts
 
-' J13 to J17: reference, state, web and mail, quick lists and user fields on the Details tab.
+' Reference, state, web and mail, quick lists and user fields on the Details tab.
 Public Class DetailsTests
 
     Private Shared Sub Pick(f As Form, item As String, button As String)

@@ -1,6 +1,6 @@
 Imports Contacts
 
-' J18 and J19: a contact's groups and the group list.
+' A contact's groups and the group list.
 Public Class GroupTests
 
     Private Shared Function NewGroup() As String

@@ -1,6 +1,6 @@
 Imports Contacts
 
-' J10, J11, J27, J28 and J29: notes, the contact lookup, the lookup grid, help and documents.
+' Notes, the contact lookup, the lookup grid, help and documents.
 Public Class LookupTests
 
     <Fact>

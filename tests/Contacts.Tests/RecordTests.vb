@@ -1,6 +1,6 @@
 Imports Contacts
 
-' J3 to J9 and J12: browsing, adding, saving, cancelling, deleting, filtering, copying and exit.
+' Browsing, adding, saving, cancelling, deleting, filtering, copying and exit.
 Public Class RecordTests
 
     ''' <summary>The Details tab, the status bar and the child lists all show the current contact.</summary>

@@ -1,6 +1,6 @@
 Imports Contacts
 
-' J24 to J26: the contact record, envelopes and lists, read from the previewer's rendering.
+' The contact record, envelopes and lists, read from the previewer's rendering.
 Public Class ReportTests
 
     <Fact>

@@ -1,6 +1,6 @@
 Imports Contacts
 
-' J2: a user without every right.
+' A user without every right.
 Public Class RightsTests
 
     <Fact>
