@@ -300,7 +300,7 @@ Partial Public Class frmMainContacts
 #Region "Special Fields"
     Private Sub rbSpecialFieldsList_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSpecialFieldsList.ItemClick
         Dim frmSpecialData As New sstDocs.sstDocs
-        frmSpecialData.ShowSpecialList(MainConnect(), 6000)
+        frmSpecialData.ShowSpecialList(MainConnect(), ModuleID)
         frmSpecialData = Nothing
     End Sub
     Private Sub rbSpecialFieldsCurrent_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSpecialFieldsCurrent.ItemClick
@@ -363,9 +363,7 @@ Partial Public Class frmMainContacts
         Dim drvPrimary As DataRowView = bsContacts.Current
         Dim guidPrimary As Guid = drvPrimary("ContactID")
         Dim frmSpecialData As New sstDocs.sstDocs
-        ' 6000 is the same value passed in rbSpecialFieldsList_ItemClick and must stay in step
-        ' with it.
-        If frmSpecialData.ShowAddSpecial(MainConnect(), 6000, guidPrimary) = 1 Then
+        If frmSpecialData.ShowAddSpecial(MainConnect(), ModuleID, guidPrimary) = 1 Then
             RefreshSpecial()
         End If
     End Sub

@@ -114,7 +114,7 @@ Module modContacts
         msDR.BeginEdit()
         With msDR
             .Item("SettingsID") = System.Guid.NewGuid
-            .Item("ModuleNo") = 6000
+            .Item("ModuleNo") = ModuleID
             .Item("OptionsString") = "00000000000000000000"
             .Item("UserGroup") = "User Defined Fields"
             .Item("User1") = "User Field 1"
