@@ -24,7 +24,6 @@ Public Class frmContactsLook
 
     Private Sub CreateRoots(ByVal tl As TreeList)
         Dim strCmd As String
-        Dim lGroupID As Guid
         Dim reader As SqlDataReader
 
         strCmd = "SELECT * FROM Contact_Groups ORDER BY Description"
@@ -58,7 +57,6 @@ Public Class frmContactsLook
         reader = MainDataReader(strCmd)
         If reader.HasRows Then
             Do While reader.Read
-                Dim obj As New Object
                 ' The value order must match the columns built in CreateColumns: company,
                 ' reference, main contact, phone.
                 Dim Values(3) As Object
@@ -75,7 +73,6 @@ Public Class frmContactsLook
     End Sub
     Private Sub CreateParentNode(ByVal tl As TreeList, ByVal GroupTitle As String, ByVal ParentID As Guid)
         Dim NewParentNode As TreeListNode = Nothing
-        Dim NewChildNode As TreeListNode
         ' A Nothing parent makes this a root node.
         NewParentNode = tl.AppendNode(New Object() {GroupTitle, "", ""}, NewParentNode)
         AddChildNodes(tl, ParentID, NewParentNode)

@@ -133,8 +133,6 @@ Partial Public Class frmMainContacts
 
     Public Sub MailEnvelope()
         If Me.bsContacts.Count > 0 Then
-            Dim drv As DataRowView = bsContacts.Current
-
             With frmPrintEnvelope
                 .memoReturn.Text = CompanyInformation(False, True, True)
                 .memoVendor.Text = ContactAddress(ContactGuid, False)
@@ -150,8 +148,6 @@ Partial Public Class frmMainContacts
     End Sub
     Private Sub rbEnvelopeRemittance_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbEnvelopeRemittance.ItemClick
         If Me.bsContacts.Count > 0 Then
-            Dim drv As DataRowView = bsContacts.Current
-
             With frmPrintEnvelope
                 .memoReturn.Text = CompanyInformation(False, True, True)
                 ' The second argument True asks ContactAddress for the remittance address. The
