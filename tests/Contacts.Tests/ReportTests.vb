@@ -1,6 +1,6 @@
 Imports Contacts
 
-' J24 to J26: the contact record, envelopes and lists, read from the previewer's rendering.
+' The contact record, envelopes and lists, read from the previewer's rendering.
 Public Class ReportTests
 
     <Fact>
@@ -41,6 +41,29 @@ Public Class ReportTests
         Dim reports = TakeReports()
         Assert.Contains("Vendor/Supplier", reports(0))
         Assert.Contains("General Contact", reports(1))
+    End Sub
+
+    <Fact>
+    Public Sub ContactWithoutCompanyAndUntitledSpecialFieldsPrints()
+        Dim id = NewContact(Unique("Nameless"))
+        Sql("UPDATE Contacts SET Company = NULL WHERE ContactID = @p0", id)
+        Sql("INSERT INTO Special (UniqueID, ParentUID, ModuleNo, GroupName, Title1, Field1) VALUES (@p0, @p1, 6000, 'Sizes', 'Shirt', 'Large')", Guid.NewGuid, id)
+        Try
+            Ui.Run(Sub(w)
+                       Dim f = OpenMain()
+                       ShowContact(f, id)
+                       Assert.Equal("", f.lblCurrentRecord.Caption)
+                       TakeReports()
+                       Click(f.rbPrintPreview)
+                       f.Close()
+                   End Sub)
+        Finally
+            Sql("DELETE FROM Special WHERE ParentUID = @p0", id)
+            Sql("DELETE FROM Contacts WHERE ContactID = @p0", id)
+        End Try
+        Dim lines = TakeReports().Single().Split({vbLf}, StringSplitOptions.None).Select(Function(l) l.Trim()).ToList()
+        Assert.Contains("Company:", lines)
+        Assert.Contains(lines, Function(l) l.StartsWith("Shirt") And l.EndsWith("Large"))
     End Sub
 
     <Fact>

@@ -133,8 +133,6 @@ Partial Public Class frmMainContacts
 
     Public Sub MailEnvelope()
         If Me.bsContacts.Count > 0 Then
-            Dim drv As DataRowView = bsContacts.Current
-
             With frmPrintEnvelope
                 .memoReturn.Text = CompanyInformation(False, True, True)
                 .memoVendor.Text = ContactAddress(ContactGuid, False)
@@ -150,8 +148,6 @@ Partial Public Class frmMainContacts
     End Sub
     Private Sub rbEnvelopeRemittance_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbEnvelopeRemittance.ItemClick
         If Me.bsContacts.Count > 0 Then
-            Dim drv As DataRowView = bsContacts.Current
-
             With frmPrintEnvelope
                 .memoReturn.Text = CompanyInformation(False, True, True)
                 ' The second argument True asks ContactAddress for the remittance address. The
@@ -300,7 +296,7 @@ Partial Public Class frmMainContacts
 #Region "Special Fields"
     Private Sub rbSpecialFieldsList_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSpecialFieldsList.ItemClick
         Dim frmSpecialData As New sstDocs.sstDocs
-        frmSpecialData.ShowSpecialList(MainConnect(), 6000)
+        frmSpecialData.ShowSpecialList(MainConnect(), ModuleID)
         frmSpecialData = Nothing
     End Sub
     Private Sub rbSpecialFieldsCurrent_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles rbSpecialFieldsCurrent.ItemClick
@@ -336,7 +332,7 @@ Partial Public Class frmMainContacts
         End Select
     End Sub
     Private Sub SaveSpecials()
-        If Me.bsSpecial.Count > 0 Then
+        If Me.bsSpecial.Count > 0 OrElse Me.EvvaRixDataSet.Special.GetChanges() IsNot Nothing Then
             Try
                 bsSpecial.EndEdit()
                 ' Update writes every pending change in the Special table, including rows removed
@@ -363,9 +359,7 @@ Partial Public Class frmMainContacts
         Dim drvPrimary As DataRowView = bsContacts.Current
         Dim guidPrimary As Guid = drvPrimary("ContactID")
         Dim frmSpecialData As New sstDocs.sstDocs
-        ' 6000 is the same value passed in rbSpecialFieldsList_ItemClick and must stay in step
-        ' with it.
-        If frmSpecialData.ShowAddSpecial(MainConnect(), 6000, guidPrimary) = 1 Then
+        If frmSpecialData.ShowAddSpecial(MainConnect(), ModuleID, guidPrimary) = 1 Then
             RefreshSpecial()
         End If
     End Sub
